@@ -26,9 +26,10 @@ Public NotInheritable Class frmBienvenida
     End Sub
 
     ''' <summary>
-    ''' Opacity starts at 0 in the designer, so the fade begins only when the form is activated.
+    ''' Opacity starts at 0 in the designer, so the fade begins when the form is first shown or
+    ''' activated (Mono raises no Activated where no window manager gives the focus).
     ''' </summary>
-    Private Sub frmBienvenida_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub frmBienvenida_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated, Me.Shown
         tmBienvenida.Enabled = True
     End Sub
 
@@ -40,8 +41,8 @@ Public NotInheritable Class frmBienvenida
         DIRECTORIO_PROGRAMA = Application.StartupPath().ToString
         DIRECTORIO_SISTEMA = Environment.SystemDirectory
         DIRECTORIO_TEMPORAL = My.Computer.FileSystem.SpecialDirectories.Temp
-        DIRECTORIO_IMAGEN_BOLA_VERDE = DIRECTORIO_PROGRAMA + "\bola_verde.jpg"
-        DIRECTORIO_IMAGEN_BOLA_ROJA = DIRECTORIO_PROGRAMA + "\bola_roja.jpg"
+        DIRECTORIO_IMAGEN_BOLA_VERDE = IO.Path.Combine(DIRECTORIO_PROGRAMA, "bola_verde.jpg")
+        DIRECTORIO_IMAGEN_BOLA_ROJA = IO.Path.Combine(DIRECTORIO_PROGRAMA, "bola_roja.jpg")
     End Sub
 
 

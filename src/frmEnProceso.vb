@@ -37,7 +37,7 @@ Public Class frmEnProceso
             Do While NUMEROS_SORTEO.Count < 90
                 ' Next excludes its upper bound, so draws fall in 1..90; repeats are redrawn until
                 ' all ninety are listed.
-                intNumero = SORTEO.Next(1, 91)
+                intNumero = Sorteo.SORTEO.Next(1, 91)
                 If Not NUMEROS_SORTEO.Contains(intNumero) Then
                     NUMEROS_SORTEO.Add(intNumero)
                     pgProgreso.Value += 1
