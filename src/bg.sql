@@ -13,4 +13,4 @@ create table numeros_cartones (id_serie integer, numero_carton integer,
     casilla26 integer, casilla27 integer);
 create table cartones_favoritos (id_serie integer, carton integer);
 insert into datos_generales (fecha_uso_primera_vez, licencia_adquirida) values (null, '');
-insert into configuracion values (5, 5, 'S', -256, 'N', 'N', 'N', 0, 30, 0);
+insert into configuracion values (5, 5, 'S', -7876870, 'N', 'N', 'N', 0, 30, 0);
