@@ -97,7 +97,7 @@ Public NotInheritable Class frmBienvenida
                 oLicencia.Show()
                 oPublicidad.Show()
             Else
-                Dim oPrincipal As frmPrincipal = New frmPrincipal
+                Dim oPrincipal As frmPrincipal = My.Forms.frmPrincipal
                 oPrincipal.Show()
             End If
             Me.Close()

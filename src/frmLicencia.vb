@@ -78,7 +78,7 @@ Public Class frmLicencia
         Next
 
         'Carga pantalla no registrado
-        Dim frm_principal As New frmPrincipal()
+        Dim frm_principal As frmPrincipal = My.Forms.frmPrincipal
         ' The main window is shown before this one closes, so one form always remains open.
         frm_principal.Show()
         Me.Close()

@@ -41,7 +41,7 @@ Public Class frmLicenciaCorrecta
                 Exit Sub
             End If
         Next i
-        Dim formulario As New frmPrincipal
+        Dim formulario As frmPrincipal = My.Forms.frmPrincipal
         formulario.Show()
         Me.Close()
     End Sub

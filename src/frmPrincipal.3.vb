@@ -492,7 +492,12 @@ Partial Public Class frmPrincipal
         End If
     End Sub
     Private Sub MostrarFinSorteo()
-
+        tTiempoEntreBolas.Enabled = False
+        SORTEO_ACTIVO = False
+        TIEMPO_PARADO = False
+        lblPausa.Visible = False
+        MsgBox("El sorteo ha finalizado.", MsgBoxStyle.Information, "Atención")
+        HabilitarDeshabilitarBotones(True)
     End Sub
     ''' <summary>
     ''' Pass False when a game starts and True when it ends. Only these four setup buttons change;
@@ -503,6 +508,68 @@ Partial Public Class frmPrincipal
         btnCartones.Enabled = bHabilitar
         btnCartonesSerie.Enabled = bHabilitar
         btnDinero.Enabled = bHabilitar
+    End Sub
+#End Region
+
+#Region "Sorteo"
+    Private Sub btnNuevoSorteo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNuevoSorteo.Click
+        tTiempoEntreBolas.Enabled = False
+        HabilitarDeshabilitarBotones(False)
+        InicializarBolas()
+        BOLAS_EN_VERDE.Clear()
+        lblPausa.Visible = False
+
+        SorteoDenumeros()
+        ' Sólo un sorteo completo de las 90 bolas empieza la partida; si se canceló no hay sorteo.
+        If NUMEROS_SORTEO.Count < 90 Then
+            HabilitarDeshabilitarBotones(True)
+            Exit Sub
+        End If
+
+        pcBolaSorteada.Visible = False
+        pcSorteando.Visible = True
+        SORTEO_ACTIVO = True
+        tTiempoEntreBolas.Interval = TIEMPO_ANTES_SORTEO * 1000
+        tTiempoEntreBolas.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Saca la siguiente bola de NUMEROS_SORTEO. Sin licencia no se sacan más de 45: la comprobación
+    ''' muestra su mensaje y para el sorteo.
+    ''' </summary>
+    Private Sub tTiempoEntreBolas_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles tTiempoEntreBolas.Tick
+        If BOLAS_EXTRAIDAS >= 45 AndAlso Not ComprobarSiDisponeDeLicencia(TipoFuncion.bolas_sorteo, True) Then
+            lblPausa.Visible = True
+            Exit Sub
+        End If
+
+        tTiempoEntreBolas.Interval = TIEMPO_ENTRE_BOLAS * 1000
+        nBola = CInt(NUMEROS_SORTEO(BOLAS_EXTRAIDAS))
+        BOLAS_EXTRAIDAS = BOLAS_EXTRAIDAS + 1
+
+        pcSorteando.Visible = False
+        pcBolaSorteada.Visible = True
+        lblBolaSorteada.Text = CStr(nBola)
+        If BOLA_ANTERIOR > 0 Then lblBolaAnterior.Text = CStr(BOLA_ANTERIOR)
+        lblBolasExtraidas.Text = CStr(BOLAS_EXTRAIDAS)
+        CambiarColorBola(nBola)
+        BOLAS_EN_VERDE.Add(nBola)
+        BOLA_ANTERIOR = nBola
+
+        If SONIDO Then
+            My.Computer.Audio.Play(IO.Path.Combine(General.DIRECTORIO_PROGRAMA, "bola" & nBola & ".wav"), AudioPlayMode.Background)
+        End If
+
+        If BOLAS_EXTRAIDAS = 90 Then
+            MostrarFinSorteo()
+        End If
+    End Sub
+
+    Private Sub btnPausa_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPausa.Click
+        If Not SORTEO_ACTIVO Then Exit Sub
+        TIEMPO_PARADO = Not TIEMPO_PARADO
+        tTiempoEntreBolas.Enabled = Not TIEMPO_PARADO
+        lblPausa.Visible = TIEMPO_PARADO
     End Sub
 #End Region
 

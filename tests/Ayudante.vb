@@ -18,8 +18,10 @@ Module Ayudante
         Next
         Dim cCarpeta As String = IO.Path.Combine(IO.Path.GetTempPath, "pcbingo-" & Guid.NewGuid.ToString("N"))
         IO.Directory.CreateDirectory(cCarpeta)
-        For Each cFichero As String In {"bg.mdb", "bola_roja.jpg", "bola_verde.jpg"}
-            IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, cFichero), IO.Path.Combine(cCarpeta, cFichero))
+        For Each cFichero As String In IO.Directory.GetFiles(AppDomain.CurrentDomain.BaseDirectory)
+            If {".mdb", ".jpg", ".wav"}.Contains(IO.Path.GetExtension(cFichero)) Then
+                IO.File.Copy(cFichero, IO.Path.Combine(cCarpeta, IO.Path.GetFileName(cFichero)))
+            End If
         Next
         DIRECTORIO_PROGRAMA = cCarpeta
         DIRECTORIO_IMAGEN_BOLA_ROJA = IO.Path.Combine(cCarpeta, "bola_roja.jpg")
@@ -74,5 +76,27 @@ Module Ayudante
     Public Function Abierta(ByVal cNombre As String) As Form
         Return Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Name = cNombre AndAlso Not f.IsDisposed)
     End Function
+
+End Module
+
+Module AyudantePrincipal
+
+    ''' <summary>
+    ''' Abre la pantalla principal como lo hace el programa sin licencia: desde frmLicencia, con
+    ''' 'No registrar'.
+    ''' </summary>
+    Public Function AbrirPrincipal() As frmPrincipal
+        Dim oLicencia As New frmLicencia
+        oLicencia.Show()
+        Mensajes(Sub() oLicencia.btnNoRegistrar.PerformClick())
+        Return CType(Abierta("frmPrincipal"), frmPrincipal)
+    End Function
+
+    ''' <summary>
+    ''' Un paso del temporizador del sorteo, sin esperar su intervalo.
+    ''' </summary>
+    Public Sub PasoDelSorteo(ByVal oPrincipal As frmPrincipal)
+        GetType(Timer).GetMethod("OnTick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(oPrincipal.tTiempoEntreBolas, {EventArgs.Empty})
+    End Sub
 
 End Module
