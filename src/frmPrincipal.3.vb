@@ -573,6 +573,46 @@ Partial Public Class frmPrincipal
     End Sub
 #End Region
 
+#Region "Botones"
+    Private Sub btnConfiguracion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnConfiguracion.Click
+        Dim oConfiguracion As New frmConfiguracion(frmConfiguracion.eTipoPestaña.tiempos)
+        oConfiguracion.ShowDialog()
+    End Sub
+
+    Private Sub btnDinero_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDinero.Click
+        Dim oConfiguracion As New frmConfiguracion(frmConfiguracion.eTipoPestaña.premios)
+        oConfiguracion.ShowDialog()
+    End Sub
+
+    Private Sub btnCartonesSerie_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCartonesSerie.Click
+        Dim oSeleccion As New frmSeleccioneCartonesJuego
+        oSeleccion.ShowDialog()
+    End Sub
+
+    Private Sub btnComprobacionManual_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnComprobacionManual.Click
+        Dim oComprobacion As New frmComprobacionManualCarton(Sorteo.BOLAS_EN_VERDE)
+        oComprobacion.ShowDialog()
+    End Sub
+
+    Private Sub btnEstablecerLicencia_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEstablecerLicencia.Click
+        Dim oLicencia As New frmLicencia
+        oLicencia.Show()
+    End Sub
+
+    Private Sub btnLicencia_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLicencia.Click
+        System.Diagnostics.Process.Start("www.renvitro.example/bingo/licencia_bingo.html")
+    End Sub
+
+    Private Sub btnAyuda_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAyuda.Click
+        System.Diagnostics.Process.Start("www.renvitro.example/bingo/ayuda_bingo.html")
+    End Sub
+
+    Private Sub btnAcercaDe_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAcercaDe.Click
+        MsgBox(My.Application.Info.ProductName & " versión " & My.Application.Info.Version.ToString & ControlChars.NewLine & ControlChars.NewLine & _
+               "Para obtener la licencia visite: www.vendor.example", MsgBoxStyle.Information, "Acerca de...")
+    End Sub
+#End Region
+
     Private Sub frmPrincipal_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The three-argument FromArgb makes an opaque colour with red 168, green 249 and blue 253.
         SplitContainer1.Panel1.BackColor = System.Drawing.Color.FromArgb(CType(168, Byte), CType(249, Byte), CType(253, Byte))

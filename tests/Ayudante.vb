@@ -38,10 +38,13 @@ Module Ayudante
 
     ''' <summary>
     ''' Ejecuta la acción y devuelve el texto de cada MsgBox que aparece mientras tanto; cada uno se
-    ''' contesta con eRespuesta.
+    ''' contesta con eRespuesta. Si se nombra una pantalla, oEnPantalla actúa sobre ella una vez, en
+    ''' cuanto se abre (para las que se abren con ShowDialog).
     ''' </summary>
-    Public Function Mensajes(ByVal oAccion As Action, Optional ByVal eRespuesta As DialogResult = DialogResult.OK) As List(Of String)
+    Public Function Mensajes(ByVal oAccion As Action, Optional ByVal eRespuesta As DialogResult = DialogResult.OK, _
+                             Optional ByVal cPantalla As String = Nothing, Optional ByVal oEnPantalla As Action(Of Form) = Nothing) As List(Of String)
         Dim aTextos As New List(Of String)
+        Dim bAtendida As Boolean = False
         Dim tVigilante As New Timer With {.Interval = 50}
         AddHandler tVigilante.Tick, Sub()
                                         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
@@ -51,15 +54,63 @@ Module Ayudante
                                             End If
                                         Next
                                     End Sub
+        ' Otro temporizador para la pantalla: mientras uno atiende su evento, Mono no lo vuelve a
+        ' lanzar, y los mensajes que abra la pantalla los contesta el primero.
+        Dim tPantalla As New Timer With {.Interval = 50}
+        AddHandler tPantalla.Tick, Sub()
+                                       Dim oPantalla As Form = If(cPantalla Is Nothing, Nothing, Abierta(cPantalla))
+                                       If Not bAtendida AndAlso oPantalla IsNot Nothing AndAlso oPantalla.Visible Then
+                                           bAtendida = True
+                                           oEnPantalla(oPantalla)
+                                       End If
+                                   End Sub
         tVigilante.Start()
+        tPantalla.Start()
         Try
             oAccion()
         Finally
-            tVigilante.Stop()
             tVigilante.Dispose()
+            tPantalla.Dispose()
         End Try
         Return aTextos
     End Function
+
+    ''' <summary>
+    ''' Pone los 27 números de un cartón (0 es una casilla en blanco), en el orden de sus casillas.
+    ''' </summary>
+    Public Sub EscribirCarton(ByVal nIdSerie As Integer, ByVal nCarton As Integer, ByVal aNumeros As Integer())
+        Dim aCasillas As New List(Of String)
+        For i As Integer = 1 To 27
+            aCasillas.Add("casilla" & i & "=" & aNumeros(i - 1))
+        Next
+        CONEXION.Ejecutar_SQL("update numeros_cartones set " & String.Join(",", aCasillas) & " where id_serie=" & nIdSerie & " and numero_carton=" & nCarton, CONEXION.Conexion, True)
+    End Sub
+
+    ''' <summary>
+    ''' Un cartón de 15 números: la casilla de la línea l y la columna c lleva (c-1)*10+l, salvo 12
+    ''' casillas en blanco (0), cuatro en cada línea.
+    ''' </summary>
+    Public Function CartonDePrueba() As Integer()
+        Dim aNumeros(26) As Integer
+        For nColumna As Integer = 1 To 9
+            For nLinea As Integer = 1 To 3
+                aNumeros((nColumna - 1) * 3 + nLinea - 1) = If((nColumna + nLinea) Mod 2 = 0 AndAlso nColumna < 9, 0, (nColumna - 1) * 10 + nLinea)
+            Next
+        Next
+        Return aNumeros
+    End Function
+
+    ''' <summary>
+    ''' Los números de una línea del cartón de prueba.
+    ''' </summary>
+    Public Function LineaDePrueba(ByVal nLinea As Integer) As Integer()
+        Dim aCarton As Integer() = CartonDePrueba()
+        Return Enumerable.Range(0, 9).Select(Function(c) aCarton(c * 3 + nLinea - 1)).Where(Function(n) n <> 0).ToArray
+    End Function
+
+    Public Sub Pulsar(ByVal oControl As Control)
+        oControl.GetType.GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(oControl, {EventArgs.Empty})
+    End Sub
 
     ''' <summary>
     ''' Atiende los eventos de las pantallas hasta que se cumple la condición, o como mucho nSegundos.
