@@ -207,7 +207,7 @@ Public Class frmPremios
         End Try
     End Sub
 
-    Private Function ComprobarTodosNumerosEstanEnVerde(ByVal aNumerosEnVerde As ArrayList, ByVal aNumerosLineaCarton As ArrayList) As Boolean
+    Friend Shared Function ComprobarTodosNumerosEstanEnVerde(ByVal aNumerosEnVerde As ArrayList, ByVal aNumerosLineaCarton As ArrayList) As Boolean
         Dim numaUtilizar As Integer
         Try
             For i = 0 To aNumerosLineaCarton.Count - 1

@@ -528,6 +528,8 @@ Partial Public Class frmPrincipal
 
         pcBolaSorteada.Visible = False
         pcSorteando.Visible = True
+        COMPROBAR_LINEA = True
+        btnLinea.Enabled = True
         SORTEO_ACTIVO = True
         tTiempoEntreBolas.Interval = TIEMPO_ANTES_SORTEO * 1000
         tTiempoEntreBolas.Enabled = True
@@ -560,7 +562,11 @@ Partial Public Class frmPrincipal
             My.Computer.Audio.Play(IO.Path.Combine(General.DIRECTORIO_PROGRAMA, "bola" & nBola & ".wav"), AudioPlayMode.Background)
         End If
 
-        If BOLAS_EXTRAIDAS = 90 Then
+        If AVISA_PREMIO Then
+            ComprobarPremiosCartonesEnJuego()
+        End If
+
+        If BOLAS_EXTRAIDAS = 90 And SORTEO_ACTIVO Then
             MostrarFinSorteo()
         End If
     End Sub
@@ -570,6 +576,84 @@ Partial Public Class frmPrincipal
         TIEMPO_PARADO = Not TIEMPO_PARADO
         tTiempoEntreBolas.Enabled = Not TIEMPO_PARADO
         lblPausa.Visible = TIEMPO_PARADO
+    End Sub
+#End Region
+
+#Region "Premios"
+    Private Sub btnLinea_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLinea.Click
+        CantarPremio(frmCantarPremio.TipoPremio.linea)
+    End Sub
+
+    Private Sub btnBingo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBingo.Click
+        CantarPremio(frmCantarPremio.TipoPremio.bingo)
+    End Sub
+
+    ''' <summary>
+    ''' El sorteo se detiene mientras se comprueba el premio cantado. Una línea correcta deja de jugar
+    ''' la línea en este sorteo, un bingo correcto lo termina, y si no es correcto el sorteo sigue.
+    ''' </summary>
+    Private Sub CantarPremio(ByVal ePremio As frmCantarPremio.TipoPremio)
+        Dim bSorteando As Boolean = tTiempoEntreBolas.Enabled
+        tTiempoEntreBolas.Enabled = False
+
+        Dim oCantarPremio As New frmCantarPremio(ePremio)
+        If oCantarPremio.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            If ePremio = frmCantarPremio.TipoPremio.bingo Then
+                MostrarFinSorteo()
+                Exit Sub
+            End If
+            COMPROBAR_LINEA = False
+            btnLinea.Enabled = False
+        End If
+
+        tTiempoEntreBolas.Enabled = bSorteando
+    End Sub
+
+    ''' <summary>
+    ''' Tras cada bola, con AVISA_PREMIO, busca línea (mientras se juega) y bingo en los cartones en
+    ''' juego. Si alguno tiene premio el sorteo se detiene y frmPremios los muestra; una línea deja de
+    ''' jugar la línea y un bingo termina el sorteo.
+    ''' </summary>
+    Private Sub ComprobarPremiosCartonesEnJuego()
+        SERIES_PREMIO = New ArrayList
+        CARTONES_PREMIADOS = New ArrayList
+        TIPO_PREMIO_CARTON = New ArrayList
+
+        For Each nSerie As Integer In Series.SERIES_EN_JUEGO
+            For Each nCarton As Integer In Series.ObtenerTodosCartonesSeriesFavoritas(nSerie)
+                Dim nLineasCompletas As Integer = 0
+                For nLinea As Integer = 1 To 3
+                    If frmPremios.ComprobarTodosNumerosEstanEnVerde(BOLAS_EN_VERDE, Series.NumerosLineaCarton(nSerie, nCarton, nLinea)) Then
+                        nLineasCompletas += 1
+                    End If
+                Next
+                If nLineasCompletas = 3 Then
+                    eTipoPremioCarton = TipoPremioEnCarton.bingo
+                ElseIf nLineasCompletas > 0 And COMPROBAR_LINEA Then
+                    eTipoPremioCarton = TipoPremioEnCarton.linea
+                Else
+                    Continue For
+                End If
+                nSeriePremio = nSerie
+                SERIES_PREMIO.Add(nSerie)
+                CARTONES_PREMIADOS.Add(nCarton)
+                TIPO_PREMIO_CARTON.Add(eTipoPremioCarton)
+            Next
+        Next
+        If CARTONES_PREMIADOS.Count = 0 Then Exit Sub
+
+        tTiempoEntreBolas.Enabled = False
+        Dim bBingo As Boolean = TIPO_PREMIO_CARTON.Contains(TipoPremioEnCarton.bingo)
+        Dim oPremios As New frmPremios(SERIES_PREMIO, CARTONES_PREMIADOS, TIPO_PREMIO_CARTON, bBingo)
+        oPremios.ShowDialog()
+
+        If bBingo Then
+            MostrarFinSorteo()
+        Else
+            COMPROBAR_LINEA = False
+            btnLinea.Enabled = False
+            tTiempoEntreBolas.Enabled = True
+        End If
     End Sub
 #End Region
 
