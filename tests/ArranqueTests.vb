@@ -3,12 +3,20 @@ Public Class ArranqueTests
     <Fact>
     Public Sub Arranque_sin_licencia_abre_la_licencia_con_la_publicidad()
         PrepararBBDD()
-        IO.File.Copy(IO.Path.Combine(DIRECTORIO_PROGRAMA, "bg.mdb"), IO.Path.Combine(Application.StartupPath, "bg.mdb"), True)
+        ' frmBienvenida abre bg.mdb en la carpeta del programa que corre las pruebas: una copia nueva
+        ' que se borra al terminar.
+        Dim cBBDD As String = IO.Path.Combine(Application.StartupPath, "bg.mdb")
+        IO.File.Copy(IO.Path.Combine(DIRECTORIO_PROGRAMA, "bg.mdb"), cBBDD, True)
         Sorteo.TIEMPO_ENTRE_BOLAS = 0
-        Dim oBienvenida As New frmBienvenida
-        oBienvenida.Show()
-
-        Assert.True(Esperar(Function() Abierta("frmLicencia") IsNot Nothing))
+        Dim oBienvenida As frmBienvenida
+        Try
+            oBienvenida = New frmBienvenida
+            oBienvenida.Show()
+            Assert.True(Esperar(Function() Abierta("frmLicencia") IsNot Nothing))
+        Finally
+            CONEXION.Conexion.Close()
+            IO.File.Delete(cBBDD)
+        End Try
         Assert.NotNull(Abierta("frmPublicidad"))
         Assert.True(oBienvenida.IsDisposed)
         Assert.Equal(5000, oBienvenida.pgBarra.Value)

@@ -14,6 +14,7 @@ Module Ayudante
     ''' </summary>
     Public Sub PrepararBBDD(Optional ByVal eLicencia As tipo_licencia = tipo_licencia.ninguna)
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+            If TypeOf f Is frmPrincipal Then CType(f, frmPrincipal).tTiempoEntreBolas.Enabled = False
             f.Dispose()
         Next
         Dim cCarpeta As String = IO.Path.Combine(IO.Path.GetTempPath, "pcbingo-" & Guid.NewGuid.ToString("N"))
