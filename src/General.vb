@@ -413,4 +413,24 @@ Module General
         Series.CargarCartonesSeriesFavoritasEnPropiedades()
     End Sub
 
+    ''' <summary>
+    ''' Returns digits, backspace (8) and Enter (13) unchanged and anything else as 0. For example
+    ''' "7" gives 55 and "a" gives 0.
+    ''' </summary>
+    Public Function SoloNumeros(ByVal Keyascii As Short) As Short
+        If InStr("1234567890", Chr(Keyascii)) = 0 Then
+            SoloNumeros = 0
+        Else
+            SoloNumeros = Keyascii
+        End If
+
+        Select Case Keyascii
+            Case 8 'retroceso
+                SoloNumeros = Keyascii
+            Case 13 'retorno de carro
+                SoloNumeros = Keyascii
+        End Select
+        Exit Function
+    End Function
+
 End Module

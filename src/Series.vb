@@ -317,7 +317,7 @@ Module Series
             While resultadoConsulta.Read
                 resultadoConsulta.Close()
 
-                If CONEXION.NumeroRegistrosDevueltos = 0 Then
+                If CONEXION.NumeroRegistrosDevueltos > 0 Then
                     Return True
                 Else
                     Return False

@@ -513,6 +513,105 @@ TerminarInsertCasilla:
 
 #End Region
 
+#Region "Casillas"
+
+    ''' <summary>
+    ''' Las 27 casillas del cartón nCarton (1 a 6) de la pantalla, txtCnN01 a txtCnN27, en el orden
+    ''' de las casillas.
+    ''' </summary>
+    Private Function ControlesCarton(ByVal nCarton As Integer) As ArrayList
+        Dim arrCasillas As New ArrayList
+
+        For iCasilla As Integer = 1 To 27
+            arrCasillas.Add(Me.Controls.Find("txtC" & nCarton & "N" & iCasilla.ToString("00"), True)(0))
+        Next
+
+        Return arrCasillas
+    End Function
+
+    ''' <summary>
+    ''' "casilla1,casilla2,…,casilla27", en el mismo orden que ControlesCarton.
+    ''' </summary>
+    Private Function NombresCamposCasillas() As String
+        Dim arrCampos As New ArrayList
+
+        For iCasilla As Integer = 1 To 27
+            arrCampos.Add("casilla" & iCasilla)
+        Next
+
+        Return String.Join(",", arrCampos.ToArray)
+    End Function
+
+    ''' <summary>
+    ''' La dirección en la hoja impresa ("R&lt;fila&gt;C&lt;columna&gt;") de cada casilla del cartón
+    ''' nCarton: tres filas de nueve bajo la celda de su nombre (filas 11, 24 y 37; columnas 2 y 12).
+    ''' </summary>
+    Private Function CasillasTextoHojaExcel(ByVal nCarton As Integer) As ArrayList
+        Dim arrDirecciones As New ArrayList
+        Dim iFilaNombre As Integer = 11 + 13 * ((nCarton - 1) \ 2)
+        Dim iColumnaNombre As Integer = If(nCarton Mod 2 = 1, 2, 12)
+
+        ' Las casillas van de arriba abajo por columnas: la casilla 5 es la fila 2 de la columna 2.
+        For iCasilla As Integer = 0 To 26
+            arrDirecciones.Add("R" & (iFilaNombre + 1 + iCasilla Mod 3) & "C" & (iColumnaNombre + iCasilla \ 3))
+        Next
+
+        Return arrDirecciones
+    End Function
+
+    ''' <summary>
+    ''' Número de casillas sin número del cartón al que pertenece la casilla.
+    ''' </summary>
+    Private Function ComprobarNumeroCasillasDeBingoCarton(ByVal txtCasilla As TextBox) As Integer
+        Dim iCasillasBingo As Integer
+
+        For Each txtRecuadro As TextBox In ControlesCarton(CInt(txtCasilla.Name.Substring(4, 1)))
+            If txtRecuadro.Text = "" Then iCasillasBingo = iCasillasBingo + 1
+        Next
+
+        Return iCasillasBingo
+    End Function
+
+    ''' <summary>
+    ''' False, con un aviso, si el número escrito en la casilla ya está en otra casilla de ese cartón
+    ''' de la serie.
+    ''' </summary>
+    Private Function ComprobarSiNumeroCasillaEditadaPerteneceSerie(ByVal txtCasilla As TextBox, ByVal sNombreSerie As String) As Boolean
+        Dim iCarton As Integer = CInt(txtCasilla.Name.Substring(4, 1))
+        Dim iCasilla As Integer = ControlesCarton(iCarton).IndexOf(txtCasilla) + 1
+        Dim sNumeroCarton As String = Me.Controls.Find("lblCarton" & iCarton, True)(0).Text.Substring(11)
+        Dim readLectura As OleDb.OleDbDataReader
+
+        readLectura = CONEXION.Ejecutar_SQL("select " & NombresCamposCasillas() & " from numeros_cartones where id_serie=" & Series.ObtenerIdSerie(sNombreSerie) & " and numero_carton=" & sNumeroCarton, CONEXION.Conexion, True)
+        While readLectura.Read
+            For iContaCasilla As Integer = 1 To 27
+                If iContaCasilla <> iCasilla AndAlso readLectura(iContaCasilla - 1).ToString = txtCasilla.Text Then
+                    readLectura.Close()
+                    MsgBox("El número " & txtCasilla.Text & " ya está en este cartón de la serie.", MsgBoxStyle.Information, "Atención")
+                    Return False
+                End If
+            Next
+        End While
+        readLectura.Close()
+
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' La casilla seleccionada por el usuario (SeleccionRecuadro la pone en amarillo), o Nothing.
+    ''' </summary>
+    Private Function ObtenerCasillaSeleccionda() As TextBox
+        For iCarton As Integer = 1 To 6
+            For Each txtRecuadro As TextBox In ControlesCarton(iCarton)
+                If txtRecuadro.BackColor = Color.Yellow Then Return txtRecuadro
+            Next
+        Next
+
+        Return Nothing
+    End Function
+
+#End Region
+
 #Region "Menu"
 
     Private Sub tsbNuevaSerie_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbNuevaSerie.Click
@@ -574,11 +673,12 @@ TerminarInsertCasilla:
 
     Private Sub tsbAbrirSerie_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbAbrirSerie.Click
         Dim fSeries As New frmSeries
-        fSeries.Show()
+        ' frmSeries deja en ID_SERIE la serie elegida al aceptar.
+        fSeries.ShowDialog()
 
         Call HabilitarRecuadros(True)
 
-        ID_SERIE = Series.ObtenerIdSerie(Me.lblnombreSerie.Text)
+        Me.cbseries.SelectedItem = Series.ObtenerNombreDeSerie(ID_SERIE)
         PAGINA = 1
 
         Call RellenarCasillasDeSerie(ID_SERIE, 1)
@@ -657,6 +757,21 @@ TerminarInsertCasilla:
 
 #End Region
 
+
+    Private Sub tsbGenerador_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbGenerador.Click
+        If ComprobarSiDisponeDeLicencia(TipoFuncion.generador_cartones, True) = False Then
+            Exit Sub
+        End If
+
+        Dim fGenerador As New frmGeneradorSeries
+        fGenerador.ShowDialog()
+
+        Call CargarPantalla()
+    End Sub
+
+    Private Sub tsbAyuda_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbAyuda.Click
+        System.Diagnostics.Process.Start("www.renvitro.example/bingo/ayuda_bingo.html")
+    End Sub
 
     Private Sub tsbAtras_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbAtras.Click
 

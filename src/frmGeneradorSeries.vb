@@ -57,8 +57,8 @@ Public Class frmGeneradorSeries
                 Return False
             End If
 
-            If Series.ComprobarNombreSerieExiste(Series.NOMBRE_NUEVA_SERIE) Then
-                MsgBox("Ya existe un nombre de serie guardada con el nombre: " & Series.NOMBRE_NUEVA_SERIE & ". Por favor, escriba otro nombre diferente.", MsgBoxStyle.OkOnly, "Atención")
+            If Series.ComprobarNombreSerieExiste(txtNombreSerie.Text) Then
+                MsgBox("Ya existe un nombre de serie guardada con el nombre: " & txtNombreSerie.Text & ". Por favor, escriba otro nombre diferente.", MsgBoxStyle.OkOnly, "Atención")
                 Return False
             End If
 

@@ -668,6 +668,11 @@ Partial Public Class frmPrincipal
         oConfiguracion.ShowDialog()
     End Sub
 
+    Private Sub btnCartones_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCartones.Click
+        Dim oCartones As New frmCartones
+        oCartones.ShowDialog()
+    End Sub
+
     Private Sub btnCartonesSerie_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCartonesSerie.Click
         Dim oSeleccion As New frmSeleccioneCartonesJuego
         oSeleccion.ShowDialog()

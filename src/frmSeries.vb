@@ -55,6 +55,7 @@ Public Class frmSeries
 
             'Si se puede salir, escribimos el ID de la serie en al var global
             Series.ID_SERIE = CInt(Me.lstSeries.SelectedItems(0).Text)
+            Me.Close()
             Exit Sub
         Catch ex As Exception
             MsgBox(ex.Message & " |Aceptar", MsgBoxStyle.OkOnly, "Error")
