@@ -290,8 +290,9 @@ salir:
             End If
 
 
-            ' A column is tried at most once per card, even when its candidate cell is rejected,
-            ' so the three extra blanks always fall in three different columns.
+            ' A column keeps at most one extra blank per card, so the three extra blanks always fall
+            ' in three different columns. A column whose candidate cell is rejected may be drawn
+            ' again, with another cell.
             If Not aColumnaBuenas.Contains(nColumna) Then
                 aColumnaBuenas.Add(nColumna)
                 aColumnaMalas.Add(ObtenerCasillaColumnaNoTengaBingo(nId_serie, nCarton, nColumna, 0))
@@ -299,6 +300,7 @@ salir:
                 ' from the cell number alone.
                 If ComprobarSiFilaCasillaMaximoCasillasBingo(nId_serie, nCarton, aColumnaMalas((aColumnaMalas.Count - 1)).ToString) Then
                     aColumnaMalas.RemoveAt(aColumnaMalas.Count - 1)
+                    aColumnaBuenas.Remove(nColumna)
                 Else
                     GuardarValorCasilla(nId_serie, nCarton, aColumnaMalas(aColumnaMalas.Count - 1), 0)
                 End If

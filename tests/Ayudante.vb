@@ -20,7 +20,7 @@ Module Ayudante
         Dim cCarpeta As String = IO.Path.Combine(IO.Path.GetTempPath, "pcbingo-" & Guid.NewGuid.ToString("N"))
         IO.Directory.CreateDirectory(cCarpeta)
         For Each cFichero As String In IO.Directory.GetFiles(AppDomain.CurrentDomain.BaseDirectory)
-            If {".mdb", ".jpg", ".wav"}.Contains(IO.Path.GetExtension(cFichero)) Then
+            If {".mdb", ".jpg", ".wav", ".xls"}.Contains(IO.Path.GetExtension(cFichero)) Then
                 IO.File.Copy(cFichero, IO.Path.Combine(cCarpeta, IO.Path.GetFileName(cFichero)))
             End If
         Next
