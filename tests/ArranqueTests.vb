@@ -57,6 +57,30 @@ Public Class LicenciaTests
         Assert.True(oLicencia.IsDisposed)
     End Sub
 
+    <Fact>
+    Public Sub Cada_licencia_limita_sus_funciones()
+        PrepararBBDD(tipo_licencia.normal)
+        Series.GuardarSerieBBDD("Una")
+
+        Assert.True(ComprobarSiDisponeDeLicencia(TipoFuncion.crear_mas_2_cartones, False, 8))
+        Assert.False(ComprobarSiDisponeDeLicencia(TipoFuncion.crear_mas_8_cartones, False, 9))
+        Assert.True(ComprobarSiDisponeDeLicencia(TipoFuncion.imprimir_cartones, False))
+        Assert.False(ComprobarSiDisponeDeLicencia(TipoFuncion.generador_cartones, False))
+        Assert.False(ComprobarSiDisponeDeLicencia(TipoFuncion.voz_sorteo, False))
+        Assert.True(ComprobarSiDisponeDeLicencia(TipoFuncion.nueva_serie, False))
+        Series.GuardarSerieBBDD("Dos")
+        Assert.False(ComprobarSiDisponeDeLicencia(TipoFuncion.nueva_serie, False))
+
+        TIPO_LICENCIA_PROGRAMA = tipo_licencia.premium
+        Assert.True(ComprobarSiDisponeDeLicencia(TipoFuncion.crear_mas_8_cartones, False, 90))
+        Assert.True(ComprobarSiDisponeDeLicencia(TipoFuncion.generador_cartones, False))
+        Assert.True(ComprobarSiDisponeDeLicencia(TipoFuncion.nueva_serie, False))
+
+        TIPO_LICENCIA_PROGRAMA = tipo_licencia.ninguna
+        Assert.False(ComprobarSiDisponeDeLicencia(TipoFuncion.imprimir_cartones, False))
+        Assert.True(ComprobarSiDisponeDeLicencia(TipoFuncion.voz_sorteo, False))
+    End Sub
+
 End Class
 
 Public Class PrincipalTests
