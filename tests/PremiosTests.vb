@@ -11,12 +11,13 @@ Public Class PremiosTests
         Return oPrincipal
     End Function
 
-    <Fact>
-    Public Sub Una_linea_correcta_muestra_su_dinero_y_el_sorteo_sigue_sin_linea()
-        Dim oPrincipal As frmPrincipal = SorteoEnMarcha(True)
+    ''' <summary>
+    ''' Canta el premio con el botón, lo da por correcto y devuelve lo que frmPremios dice del dinero,
+    ''' junto con los mensajes que aparecen.
+    ''' </summary>
+    Private Function CantarCorrecto(ByVal oPrincipal As frmPrincipal, ByVal btnCantar As Button, ByRef aTextos As List(Of String)) As String
         Dim cPremio As String = ""
-
-        Mensajes(Sub() oPrincipal.btnLinea.PerformClick(), cPantalla:="frmCantarPremio", oEnPantalla:=
+        aTextos = Mensajes(Sub() btnCantar.PerformClick(), cPantalla:="frmCantarPremio", oEnPantalla:=
             Sub(f)
                 Assert.False(oPrincipal.tTiempoEntreBolas.Enabled)
                 Mensajes(Sub() CType(f, frmCantarPremio).btnCorrecto.PerformClick(), cPantalla:="frmPremios", oEnPantalla:=
@@ -25,8 +26,16 @@ Public Class PremiosTests
                         p.Close()
                     End Sub)
             End Sub)
+        Return cPremio.Replace(",", ".")
+    End Function
 
-        Assert.Equal("Al ganador de la línea le corresponden: 15.00€", cPremio.Replace(",", "."))
+    <Fact>
+    Public Sub Una_linea_correcta_muestra_su_dinero_y_el_sorteo_sigue_sin_linea()
+        Dim oPrincipal As frmPrincipal = SorteoEnMarcha(True)
+        Dim aTextos As List(Of String) = Nothing
+
+        Assert.Equal("Al ganador de la línea le corresponden: 15.00€", CantarCorrecto(oPrincipal, oPrincipal.btnLinea, aTextos))
+        Assert.Empty(aTextos)
         Assert.False(oPrincipal.btnLinea.Enabled)
         Assert.True(oPrincipal.tTiempoEntreBolas.Enabled)
     End Sub
@@ -45,18 +54,9 @@ Public Class PremiosTests
     <Fact>
     Public Sub Un_bingo_correcto_muestra_su_dinero_y_termina_el_sorteo()
         Dim oPrincipal As frmPrincipal = SorteoEnMarcha(True)
-        Dim cPremio As String = ""
+        Dim aTextos As List(Of String) = Nothing
 
-        Dim aTextos = Mensajes(Sub() oPrincipal.btnBingo.PerformClick(), cPantalla:="frmCantarPremio", oEnPantalla:=
-            Sub(f)
-                Mensajes(Sub() CType(f, frmCantarPremio).btnCorrecto.PerformClick(), cPantalla:="frmPremios", oEnPantalla:=
-                    Sub(p)
-                        cPremio = CType(p, frmPremios).lblPremioSinCarton.Text
-                        p.Close()
-                    End Sub)
-            End Sub)
-
-        Assert.Equal("Al ganador del bingo le corresponden: 35.00€", cPremio.Replace(",", "."))
+        Assert.Equal("Al ganador del bingo le corresponden: 35.00€", CantarCorrecto(oPrincipal, oPrincipal.btnBingo, aTextos))
         Assert.Contains("finalizado", aTextos.Single)
         Assert.False(Sorteo.SORTEO_ACTIVO)
         Assert.False(oPrincipal.tTiempoEntreBolas.Enabled)
