@@ -384,10 +384,6 @@ Module General
         If General.ComprobarSiDisponeDeLicencia(TipoFuncion.voz_sorteo, False) = False Then
             'no dispone de la voz en el sorteo
             Sorteo.SONIDO = False
-        Else
-            ' The licence check decides SONIDO here, replacing the value read from
-            ' EstablecerTieneSonido just above.
-            Sorteo.SONIDO = True
         End If
 
         'buscamos el color de las casillas del bingo

@@ -54,11 +54,9 @@ Public NotInheritable Class frmBienvenida
         TIEMPO_ENTRE_BOLAS = TiempoEntreBolas()
         SONIDO = EstablecerTieneSonido()
 
-        ' The licence check overrides the sound setting read above in both branches.
+        ' The saved sound setting is kept, but forced off when the voz_sorteo licence check fails.
         If Not ComprobarSiDisponeDeLicencia(TipoFuncion.voz_sorteo, False, 0) Then
             SONIDO = False
-        Else
-            SONIDO = True
         End If
 
         COLOR_CASILLA_BINGO = CInt(ColorCasillasBingo())

@@ -143,9 +143,8 @@ Public Class frmComprobacionManualCarton
             MsgBox(ex.Message & " |ComprobarLineaCartones", MsgBoxStyle.Critical, "Error")
             Return False
         End Try
-        ' True means the check ran, even if no card won. In that case the panel opens with no new
-        ' entries.
-        Return True
+        ' True only when some card won a line or a bingo; the callers read False as no prize.
+        Return Me.CARTONES_PREMIADOS_CON_LINEA.Count > 0 OrElse Me.CARTONES_PREMIADOS_CON_BINGO.Count > 0
     End Function
     Private Function NumerosLineaCarton(ByVal id_serie As Integer, ByVal nCarton As Integer, ByVal nLinea As Integer) As ArrayList
         Dim cqry As String = ""

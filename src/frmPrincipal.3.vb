@@ -527,6 +527,7 @@ Partial Public Class frmPrincipal
         End If
 
         pcBolaSorteada.Visible = False
+        lblBolaSorteada.Visible = False
         pcSorteando.Visible = True
         COMPROBAR_LINEA = True
         btnLinea.Enabled = True
@@ -552,6 +553,7 @@ Partial Public Class frmPrincipal
         pcSorteando.Visible = False
         pcBolaSorteada.Visible = True
         lblBolaSorteada.Text = CStr(nBola)
+        lblBolaSorteada.Visible = True
         If BOLA_ANTERIOR > 0 Then lblBolaAnterior.Text = CStr(BOLA_ANTERIOR)
         lblBolasExtraidas.Text = CStr(BOLAS_EXTRAIDAS)
         CambiarColorBola(nBola)

@@ -3,6 +3,7 @@ Public Class ArranqueTests
     <Fact>
     Public Sub Arranque_sin_licencia_abre_la_licencia_con_la_publicidad()
         PrepararBBDD()
+        CONEXION.Ejecutar_SQL("update configuracion set sonido='N'", CONEXION.Conexion, True)
         ' frmBienvenida abre bg.mdb en la carpeta del programa que corre las pruebas: una copia nueva
         ' que se borra al terminar.
         Dim cBBDD As String = IO.Path.Combine(Application.StartupPath, "bg.mdb")
@@ -22,6 +23,7 @@ Public Class ArranqueTests
         Assert.Equal(5000, oBienvenida.pgBarra.Value)
         Assert.Equal(5, Sorteo.TIEMPO_ENTRE_BOLAS)
         Assert.Equal(tipo_licencia.ninguna, TIPO_LICENCIA_PROGRAMA)
+        Assert.False(Sorteo.SONIDO)
     End Sub
 
 End Class

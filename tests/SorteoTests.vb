@@ -11,11 +11,13 @@ Public Class SorteoTests
         Assert.Equal(90, Sorteo.NUMEROS_SORTEO.Cast(Of Integer).Distinct.Count)
         Assert.False(oPrincipal.btnConfiguracion.Enabled)
         Assert.Equal(0, Sorteo.BOLAS_EXTRAIDAS)
+        Assert.False(oPrincipal.lblBolaSorteada.Visible)
 
         Assert.True(Esperar(Function() Sorteo.BOLAS_EXTRAIDAS = 1, 5))
         Dim dPrimera As Date = Now
         Dim nPrimera As Integer = CInt(Sorteo.NUMEROS_SORTEO(0))
         Assert.Equal(CStr(nPrimera), oPrincipal.lblBolaSorteada.Text)
+        Assert.True(oPrincipal.lblBolaSorteada.Visible)
         Assert.Equal(Color.Green, oPrincipal.panelBolas.Controls("lblBola" & nPrimera).BackColor)
         Assert.Equal({nPrimera}, Sorteo.BOLAS_EN_VERDE.Cast(Of Integer).ToArray)
 

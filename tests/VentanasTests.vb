@@ -60,6 +60,15 @@ Public Class ConfiguracionTests
         Assert.False(Sorteo.SONIDO)
     End Sub
 
+    <Fact>
+    Public Sub El_sonido_guardado_apagado_sigue_apagado_al_cargar_la_configuracion_como_al_arrancar()
+        PrepararBBDD()
+        Assert.True(Sorteo.SONIDO)
+        CONEXION.Ejecutar_SQL("update configuracion set sonido='N'", CONEXION.Conexion, True)
+        CargarValoresConfiguracion()
+        Assert.False(Sorteo.SONIDO)
+    End Sub
+
 End Class
 
 Public Class CartonesEnJuegoTests
@@ -102,7 +111,7 @@ End Class
 Public Class ComprobacionManualTests
 
     <Fact>
-    Public Sub Lista_los_cartones_con_bingo_y_con_linea_de_las_bolas_ya_sorteadas()
+    Public Sub Lista_los_cartones_con_bingo_y_con_linea_de_las_bolas_ya_sorteadas_y_si_no_hay_premio_lo_dice()
         PrepararBBDD()
         Series.GuardarSerieBBDD("Sala")
         Dim nSerie As Integer = Series.ObtenerIdSerie("Sala")
@@ -115,18 +124,23 @@ Public Class ComprobacionManualTests
         Dim oPrincipal As frmPrincipal = AbrirPrincipal()
 
         Dim cResultado As String = ""
-        Mensajes(Sub() oPrincipal.btnComprobacionManual.PerformClick(), cPantalla:="frmComprobacionManualCarton", oEnPantalla:=
+        Dim aTextos = Mensajes(Sub() oPrincipal.btnComprobacionManual.PerformClick(), cPantalla:="frmComprobacionManualCarton", oEnPantalla:=
             Sub(f)
                 Dim oComprobacion = CType(f, frmComprobacionManualCarton)
                 oComprobacion.btnComprobarEnSerie.PerformClick()
                 Assert.True(oComprobacion.pPanel.Visible)
                 cResultado = oComprobacion.txtBingo.Text
+                oComprobacion.btnCerrarPanel.PerformClick()
+                oComprobacion.clbCartones.SetItemChecked(2, True)
+                oComprobacion.btnComprobarCarton.PerformClick()
+                Assert.False(oComprobacion.pPanel.Visible)
                 oComprobacion.btnCerrar.PerformClick()
             End Sub)
 
         Assert.DoesNotContain("Bingo", cResultado)
         Assert.Contains("líneas en el actual sorteo:" & vbCrLf & vbCrLf & "Cartón Nº1" & vbCrLf & "Cartón Nº1" & vbCrLf & "Cartón Nº2" & vbCrLf & "Cartón Nº2" & vbCrLf, cResultado)
         Assert.DoesNotContain("Nº3", cResultado)
+        Assert.Contains("No hay ningún premio", aTextos.Single)
     End Sub
 
     <Fact>
