@@ -79,6 +79,7 @@ Public Class frmConfiguracion
         Catch ex As Exception
             MsgBox(ex.Message & " |CargarTiempos", MsgBoxStyle.Critical, "Error")
         End Try
+        If Not dr Is Nothing Then dr.Close()
     End Sub
 
     Private Sub CargarPremios()
@@ -105,6 +106,7 @@ Public Class frmConfiguracion
         Catch ex As Exception
             MsgBox(ex.Message & " |CargarPremios", MsgBoxStyle.Critical, "Error")
         End Try
+        If Not dr Is Nothing Then dr.Close()
     End Sub
 
     Private Sub CargarCartones()
@@ -126,6 +128,7 @@ Public Class frmConfiguracion
         Catch ex As Exception
             MsgBox(ex.Message & " |CargarCartones", MsgBoxStyle.Critical, "Error")
         End Try
+        If Not dr Is Nothing Then dr.Close()
     End Sub
 
     Private Sub CargarOtros()
@@ -150,6 +153,7 @@ Public Class frmConfiguracion
         Catch ex As Exception
             MsgBox(ex.Message & " |CargarOtros", MsgBoxStyle.Critical, "Error")
         End Try
+        If Not dr Is Nothing Then dr.Close()
     End Sub
 
 #End Region
@@ -237,6 +241,7 @@ Public Class frmConfiguracion
                 jugar_series_pc = "N"
             End If
             CONEXION.Ejecutar_SQL("update configuracion set avisar_premio='" & avisar_premio & "',jugar_series_pc='" & jugar_series_pc & "'", CONEXION.Conexion, True)
+            If Me.cbJugarConCartonesPC.Checked <> Series.JUGAR_SERIES_PC Then cbJugarConCartonesPC_CheckedChanged(Me.cbJugarConCartonesPC, EventArgs.Empty)
         Catch ex As Exception
             MsgBox(ex.Message & " |GuardarPestañaCartones", MsgBoxStyle.Critical, "Error")
         End Try
@@ -292,10 +297,11 @@ Public Class frmConfiguracion
     End Sub
 
     ''' <summary>
-    ''' This runs as soon as the box changes, before anything is saved. It also fires from
-    ''' CargarCartones when loading sets Checked to True, clearing the series and cards in play.
+    ''' Runs when GuardarPestañaCartones saves a value of the box other than the one in force, not
+    ''' when the box is loaded or changed without saving, so the series and cards in play change
+    ''' only with the saved setting.
     ''' </summary>
-    Private Sub cbJugarConCartonesPC_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbJugarConCartonesPC.CheckedChanged
+    Private Sub cbJugarConCartonesPC_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
         SERIES_EN_JUEGO.Clear()
         CARTONES_EN_JUEGO.Clear()
         If cbJugarConCartonesPC.Checked Then

@@ -278,7 +278,7 @@ Module Series
     ''' <summary>
     ''' Uses the highest numero_carton as the card count. This equals the count only while cards are
     ''' numbered 1 to n without gaps, as GuardarNumeroCartonesSerieCreada creates them. Returns 0
-    ''' when no row is read.
+    ''' when the series has no cards.
     ''' </summary>
     Public Function ObtenerNumeroDeCartonesSerie(ByVal nIdSerie As Integer) As Integer
         ' Si todo va bien y todo sale bien se devuelve el número de cartones que hay creados de una determinada serie.
@@ -289,7 +289,7 @@ Module Series
             resultadoConsulta = CONEXION.Ejecutar_SQL("select max(numero_carton) as Valor from numeros_cartones where id_serie=" & nIdSerie, CONEXION.Conexion, True)
 
             While resultadoConsulta.Read
-                If Not resultadoConsulta.Item(0) Is Nothing Then
+                If Not IsDBNull(resultadoConsulta.Item(0)) Then
                     nNumero = resultadoConsulta.Item(0)
                 End If
 
@@ -297,7 +297,7 @@ Module Series
         Catch excepcion As Exception
             MsgBox(excepcion.Message & " |ObtenerNumeroDeCartonesSerie", MsgBoxStyle.Critical, "Error")
         End Try
-        resultadoConsulta.Close()
+        If Not resultadoConsulta Is Nothing Then resultadoConsulta.Close()
 
         Return nNumero
     End Function
@@ -326,7 +326,7 @@ Module Series
         Catch excepcion As Exception
             MsgBox(excepcion.Message & " |ObtenerNumeroDeCartonesSerie", MsgBoxStyle.Critical, "Error")
         End Try
-        resultadoConsulta.Close()
+        If Not resultadoConsulta Is Nothing Then resultadoConsulta.Close()
 
         Return Nothing
     End Function
@@ -345,12 +345,13 @@ Module Series
 
             While resultadoConsulta.Read
                 nNumero = resultadoConsulta.Item(0)
+                resultadoConsulta.Close()
                 Return nNumero
             End While
         Catch excepcion As Exception
             MsgBox(excepcion.Message & " |ObtenerNumeroDeCartonesSerie", MsgBoxStyle.Critical, "Error")
         End Try
-        resultadoConsulta.Close()
+        If Not resultadoConsulta Is Nothing Then resultadoConsulta.Close()
 
         Return Nothing
     End Function
@@ -368,14 +369,14 @@ Module Series
             resultadoConsulta = CONEXION.Ejecutar_SQL("select max(numero_carton) as Valor from numeros_cartones where id_serie=" & ObtenerIdSerie(cNombreSerie), CONEXION.Conexion, True)
 
             While resultadoConsulta.Read
-                If Not resultadoConsulta.Item(0) Is Nothing Then
+                If Not IsDBNull(resultadoConsulta.Item(0)) Then
                     nNumero = resultadoConsulta.Item(0)
                 End If
 
             End While
         Catch excepcion As Exception
         End Try
-        resultadoConsulta.Close()
+        If Not resultadoConsulta Is Nothing Then resultadoConsulta.Close()
         Return nNumero
     End Function
 
@@ -389,12 +390,14 @@ Module Series
             resultadoConsulta = CONEXION.Ejecutar_SQL("select id_serie from series where nombre_serie='" & Replace(cNombreSerie, "'", "''") & "'", CONEXION.Conexion, True)
 
             While resultadoConsulta.Read
-                Return resultadoConsulta.Item("id_serie")
+                Dim nId As Integer = resultadoConsulta.Item("id_serie")
+                resultadoConsulta.Close()
+                Return nId
             End While
         Catch excepcion As Exception
             MsgBox(excepcion.Message & " |ObtenerNumeroDeCartonesSerie", MsgBoxStyle.Critical, "Error")
         End Try
-        resultadoConsulta.Close()
+        If Not resultadoConsulta Is Nothing Then resultadoConsulta.Close()
 
         Return Nothing
 
@@ -417,7 +420,7 @@ Module Series
         Catch excepcion As Exception
             MsgBox(excepcion.Message & " |ObtenerNumeroDeCartonesSerie", MsgBoxStyle.Critical, "Error")
         End Try
-        resultadoConsulta.Close()
+        If Not resultadoConsulta Is Nothing Then resultadoConsulta.Close()
 
         Return aNombresSeries
     End Function
@@ -440,7 +443,7 @@ Module Series
         Catch excepcion As Exception
             MsgBox(excepcion.Message & " |ObtenerNumeroDeCartonesSerie", MsgBoxStyle.Critical, "Error")
         End Try
-        resultadoConsulta.Close()
+        If Not resultadoConsulta Is Nothing Then resultadoConsulta.Close()
 
         Return nColorCasillaBigo
     End Function
@@ -458,10 +461,12 @@ Module Series
             While resultadoConsulta.Read
                 If resultadoConsulta.Item("jugar_series_pc").ToString = "S" Then
                     JUGAR_SERIES_PC = True
+                    resultadoConsulta.Close()
 
                     Return True
                 Else
                     JUGAR_SERIES_PC = False
+                    resultadoConsulta.Close()
 
                     Return False
                 End If
@@ -469,7 +474,7 @@ Module Series
         Catch excepcion As Exception
             MsgBox(excepcion.Message & " |ObtenerJugarSeriesPc", MsgBoxStyle.Critical, "Error")
         End Try
-        resultadoConsulta.Close()
+        If Not resultadoConsulta Is Nothing Then resultadoConsulta.Close()
 
     End Function
 
@@ -490,7 +495,7 @@ Module Series
         Catch excepcion As Exception
             MsgBox(excepcion.Message & " |ObtenerJugarSeriesPc", MsgBoxStyle.Critical, "Error")
         End Try
-        resultadoConsulta.Close()
+        If Not resultadoConsulta Is Nothing Then resultadoConsulta.Close()
 
         Return nUltimoIdSerieJugada
     End Function
@@ -511,7 +516,7 @@ Module Series
         Catch excepcion As Exception
             MsgBox(excepcion.Message & " |ObtenerTodasSeriesFavoritas", MsgBoxStyle.Critical, "Error")
         End Try
-        resultadoConsulta.Close()
+        If Not resultadoConsulta Is Nothing Then resultadoConsulta.Close()
 
         Return aSeriesFavoritas
     End Function
@@ -532,14 +537,14 @@ Module Series
         Catch excepcion As Exception
             MsgBox(excepcion.Message & " |ObtenerTodasSeriesFavoritas", MsgBoxStyle.Critical, "Error")
         End Try
-        resultadoConsulta.Close()
+        If Not resultadoConsulta Is Nothing Then resultadoConsulta.Close()
 
         Return aCartones
     End Function
 
     ''' <summary>
     ''' Same query as ObtenerNumeroDeCartonesSerie: the highest card number of the series, or 0 when
-    ''' no row is read.
+    ''' the series has no cards.
     ''' </summary>
     Public Function UltimoCartonDeSerie(ByVal Id_Serie As Integer) As Integer
         Dim nNumero As Integer
@@ -549,7 +554,7 @@ Module Series
             resultadoConsulta = CONEXION.Ejecutar_SQL("select max(numero_carton) as Valor from numeros_cartones where id_serie=" & Id_Serie, CONEXION.Conexion, True)
 
             While resultadoConsulta.Read
-                If Not resultadoConsulta.Item(0) Is Nothing Then
+                If Not IsDBNull(resultadoConsulta.Item(0)) Then
                     nNumero = resultadoConsulta.Item(0)
                 End If
 
@@ -557,7 +562,7 @@ Module Series
         Catch excepcion As Exception
             MsgBox(excepcion.Message & " |UltimoCartonDeSerie", MsgBoxStyle.Critical, "Error")
         End Try
-        resultadoConsulta.Close()
+        If Not resultadoConsulta Is Nothing Then resultadoConsulta.Close()
         Return nNumero
     End Function
 
@@ -582,7 +587,7 @@ Module Series
         Catch excepcion As Exception
             MsgBox(excepcion.Message & " |ObtenerNombreDeSerie", MsgBoxStyle.Critical, "Error")
         End Try
-        resultadoConsulta.Close()
+        If Not resultadoConsulta Is Nothing Then resultadoConsulta.Close()
         Return cNombreSerie
     End Function
 
@@ -610,7 +615,7 @@ Module Series
         Catch excepcion As Exception
             MsgBox(excepcion.Message & " |ObtenerNumerosLineaCarton", MsgBoxStyle.Critical, "Error")
         End Try
-        resultadoConsulta.Close()
+        If Not resultadoConsulta Is Nothing Then resultadoConsulta.Close()
         Return aNumeros
     End Function
 
@@ -669,6 +674,7 @@ Module Series
                     aNumeros.Add(resultadoConsulta.Item(i))
                 Next
             End While
+            resultadoConsulta.Close()
             Return aNumeros
         Catch excepcion As Exception
             MsgBox(excepcion.Message & " |NumeroLineaCarton", MsgBoxStyle.Critical, "Error")
@@ -694,7 +700,7 @@ Module Series
         Catch excepcion As Exception
             MsgBox(excepcion.Message & " |NumeroSeriesCreadas", MsgBoxStyle.Critical, "Error")
         End Try
-        resultadoConsulta.Close()
+        If Not resultadoConsulta Is Nothing Then resultadoConsulta.Close()
         Return nNumero
     End Function
 

@@ -194,6 +194,7 @@ Module Sorteo
                 nTiempo = drResultado.Item("tiempo_antes_comienzo")
 
             End While
+            drResultado.Close()
         Catch ex As Exception
             MsgBox(ex.Message & "|EstablecerTiempoAntesPartida", MsgBoxStyle.Critical, "Error")
         End Try
@@ -221,6 +222,7 @@ Module Sorteo
                 nTiempo = drResultado.Item("tiempo_entre_bolas")
 
             End While
+            drResultado.Close()
         Catch ex As Exception
             MsgBox(ex.Message & "|TiempoEntreBolas", MsgBoxStyle.Critical, "Error")
         End Try
@@ -253,6 +255,7 @@ Module Sorteo
                 End If
 
             End While
+            drResultado.Close()
         Catch ex As Exception
             MsgBox(ex.Message & "|EstablecerTieneSonido", MsgBoxStyle.Critical, "Error")
         End Try
@@ -281,6 +284,7 @@ Module Sorteo
                 End If
 
             End While
+            drResultado.Close()
         Catch ex As Exception
             MsgBox(ex.Message & "|JugarConDinero", MsgBoxStyle.Critical, "Error")
         End Try
@@ -311,6 +315,7 @@ Module Sorteo
                 End If
 
             End While
+            drResultado.Close()
         Catch ex As Exception
             MsgBox(ex.Message & "|AvisarPremioGanado", MsgBoxStyle.Critical, "Error")
         End Try
@@ -341,6 +346,7 @@ Module Sorteo
                 dResultado = drResultado.Item("dinero_jugado")
 
             End While
+            drResultado.Close()
         Catch ex As Exception
             MsgBox(ex.Message & "|AvisarPremioGanado", MsgBoxStyle.Critical, "Error")
         End Try
@@ -369,6 +375,7 @@ Module Sorteo
                 nResultado = CInt(CDec(drResultado.Item("porcentaje_linea")))
 
             End While
+            drResultado.Close()
         Catch ex As Exception
             MsgBox(ex.Message & "|PorcentajePrimeroLinea", MsgBoxStyle.Critical, "Error")
         End Try

@@ -217,8 +217,8 @@ TerminarInsertCasilla:
         Try
 
             ' Raised so that writing the values into the boxes does not trigger validation or
-            ' saves. This method never lowers it; the caller, or the next key typed into a cell,
-            ' does.
+            ' saves. This method never lowers it; the caller, the next key typed into a cell or a
+            ' toolbar edit of a cell does.
             RELLENAR_DATOS_CARTON = True
 
             ' EscribirNombreCarton cuts the first 11 characters off these labels, which is exactly
@@ -280,7 +280,7 @@ TerminarInsertCasilla:
             MsgBox(ex.Message & " |RellenarCasillasDeSerie", MsgBoxStyle.Critical, "Error")
         End Try
 
-        readLectura.Close()
+        If Not readLectura Is Nothing Then readLectura.Close()
 
     End Sub
 
@@ -384,7 +384,7 @@ TerminarInsertCasilla:
 
         ' Typing into a cell lowers the fill guard, so the TextChanged that follows the key is
         ' validated and saved. After a series is picked in the combo, the guard stays raised until
-        ' this point.
+        ' this point or a toolbar edit of a cell.
         RELLENAR_DATOS_CARTON = False
 
         Dim key As Short
@@ -402,7 +402,7 @@ TerminarInsertCasilla:
     End Sub
 
     Private Sub CuadroTextopierdeFoco(ByVal sender As Object, ByVal e As System.EventArgs) Handles _
-            txtC1N01.LostFocus, txtC1N27.LostFocus, txtC1N24.LostFocus, txtC1N21.LostFocus, txtC1N18.LostFocus, txtC1N15.LostFocus, txtC1N12.LostFocus, txtC1N09.LostFocus, txtC1N06.LostFocus, txtC1N03.LostFocus, txtC1N26.LostFocus, txtC1N23.LostFocus, txtC1N20.LostFocus, txtC1N17.LostFocus, txtC1N14.LostFocus, txtC1N11.LostFocus, txtC1N08.LostFocus, txtC1N05.LostFocus, txtC1N02.LostFocus, txtC1N02.TextChanged, txtC1N25.LostFocus, txtC1N22.LostFocus, txtC1N19.LostFocus, txtC1N16.LostFocus, txtC1N13.LostFocus, txtC1N10.LostFocus, txtC1N07.LostFocus, txtC1N04.LostFocus, _
+            txtC1N01.LostFocus, txtC1N27.LostFocus, txtC1N24.LostFocus, txtC1N21.LostFocus, txtC1N18.LostFocus, txtC1N15.LostFocus, txtC1N12.LostFocus, txtC1N09.LostFocus, txtC1N06.LostFocus, txtC1N03.LostFocus, txtC1N26.LostFocus, txtC1N23.LostFocus, txtC1N20.LostFocus, txtC1N17.LostFocus, txtC1N14.LostFocus, txtC1N11.LostFocus, txtC1N08.LostFocus, txtC1N05.LostFocus, txtC1N02.LostFocus, txtC1N25.LostFocus, txtC1N22.LostFocus, txtC1N19.LostFocus, txtC1N16.LostFocus, txtC1N13.LostFocus, txtC1N10.LostFocus, txtC1N07.LostFocus, txtC1N04.LostFocus, _
             txtC2N27.LostFocus, txtC2N24.LostFocus, txtC2N21.LostFocus, txtC2N18.LostFocus, txtC2N15.LostFocus, txtC2N12.LostFocus, txtC2N09.LostFocus, txtC2N06.LostFocus, txtC2N03.LostFocus, txtC2N26.LostFocus, txtC2N23.LostFocus, txtC2N20.LostFocus, txtC2N17.LostFocus, txtC2N14.LostFocus, txtC2N11.LostFocus, txtC2N08.LostFocus, txtC2N05.LostFocus, txtC2N25.LostFocus, txtC2N22.LostFocus, txtC2N19.LostFocus, txtC2N16.LostFocus, txtC2N13.LostFocus, txtC2N10.LostFocus, txtC2N07.LostFocus, txtC2N04.LostFocus, txtC2N01.LostFocus, _
             txtC3N27.LostFocus, txtC3N24.LostFocus, txtC3N21.LostFocus, txtC3N18.LostFocus, txtC3N15.LostFocus, txtC3N12.LostFocus, txtC3N09.LostFocus, txtC3N06.LostFocus, txtC3N03.LostFocus, txtC3N26.LostFocus, txtC3N23.LostFocus, txtC3N20.LostFocus, txtC3N17.LostFocus, txtC3N14.LostFocus, txtC3N11.LostFocus, txtC3N08.LostFocus, txtC3N05.LostFocus, txtC3N02.LostFocus, txtC3N25.LostFocus, txtC3N22.LostFocus, txtC3N19.LostFocus, txtC3N16.LostFocus, txtC3N13.LostFocus, txtC3N10.LostFocus, txtC3N07.LostFocus, txtC3N04.LostFocus, txtC3N01.LostFocus, _
             txtC4N27.LostFocus, txtC4N24.LostFocus, txtC4N21.LostFocus, txtC4N18.LostFocus, txtC4N15.LostFocus, txtC4N12.LostFocus, txtC4N09.LostFocus, txtC4N06.LostFocus, txtC4N03.LostFocus, txtC4N26.LostFocus, txtC4N23.LostFocus, txtC4N20.LostFocus, txtC4N17.LostFocus, txtC4N14.LostFocus, txtC4N11.LostFocus, txtC4N08.LostFocus, txtC4N05.LostFocus, txtC4N02.LostFocus, txtC4N25.LostFocus, txtC4N22.LostFocus, txtC4N19.LostFocus, txtC4N16.LostFocus, txtC4N13.LostFocus, txtC4N10.LostFocus, txtC4N07.LostFocus, txtC4N04.LostFocus, txtC4N01.LostFocus, _
@@ -751,6 +751,7 @@ TerminarInsertCasilla:
 
         Catch ex As Exception
             MsgBox(ex.Message & " |tsbImprimir_Click", MsgBoxStyle.Critical, "Error")
+            oEXCELApp.Quit()
         End Try
 
     End Sub
@@ -843,7 +844,9 @@ TerminarInsertCasilla:
                     Exit Sub
                 Else
                     ' Setting the text raises TextChanged, which applies the licence, blank-cell
-                    ' and series checks and saves when allowed.
+                    ' and series checks and saves when allowed. Like a key typed into the cell,
+                    ' this edit lowers the fill guard.
+                    RELLENAR_DATOS_CARTON = False
                     txtRecuadro.Text = CStr(iNumero)
                     txtRecuadro.BackColor = Color.White
                 End If
@@ -874,7 +877,9 @@ TerminarInsertCasilla:
 
             Try
                 txtRecuadro.BackColor = Color.FromArgb(COLOR_CASILLA_BINGO)
-                ' Emptying the box raises TextChanged, which stores 0 for the cell.
+                ' Emptying the box raises TextChanged, which stores 0 for the cell; like a key
+                ' typed into the cell, this edit lowers the fill guard.
+                RELLENAR_DATOS_CARTON = False
                 txtRecuadro.Text = ""
             Catch ex3 As Exception
                 MsgBox("Por favor, escriba un número un número comprendido entre el 1 y el 90", MsgBoxStyle.Information, "Atención")

@@ -2536,7 +2536,7 @@ Partial Class frmCartones
         Me.tsbAbrirSerie.Size = New System.Drawing.Size(60, 49)
         Me.tsbAbrirSerie.Text = "Abrir serie"
         Me.tsbAbrirSerie.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
-        Me.tsbAbrirSerie.ToolTipText = "Nueva"
+        Me.tsbAbrirSerie.ToolTipText = "Abrir serie"
         '
         'tsbModificar
         '
@@ -2546,7 +2546,7 @@ Partial Class frmCartones
         Me.tsbModificar.Size = New System.Drawing.Size(80, 49)
         Me.tsbModificar.Text = "Modificar serie"
         Me.tsbModificar.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
-        Me.tsbModificar.ToolTipText = "Nueva"
+        Me.tsbModificar.ToolTipText = "Modificar serie"
         '
         'tsbEliminar
         '
@@ -2556,7 +2556,7 @@ Partial Class frmCartones
         Me.tsbEliminar.Size = New System.Drawing.Size(73, 49)
         Me.tsbEliminar.Text = "Eliminar serie"
         Me.tsbEliminar.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
-        Me.tsbEliminar.ToolTipText = "Nueva"
+        Me.tsbEliminar.ToolTipText = "Eliminar serie"
         '
         'tsbGenerador
         '
@@ -2566,7 +2566,7 @@ Partial Class frmCartones
         Me.tsbGenerador.Size = New System.Drawing.Size(108, 49)
         Me.tsbGenerador.Text = "Generador de series"
         Me.tsbGenerador.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
-        Me.tsbGenerador.ToolTipText = "Nueva"
+        Me.tsbGenerador.ToolTipText = "Generador de series"
         '
         'ToolStripSeparator1
         '
@@ -2581,7 +2581,7 @@ Partial Class frmCartones
         Me.tsbIntroducirNumero.Size = New System.Drawing.Size(97, 49)
         Me.tsbIntroducirNumero.Text = "Introducir número"
         Me.tsbIntroducirNumero.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
-        Me.tsbIntroducirNumero.ToolTipText = "Nueva"
+        Me.tsbIntroducirNumero.ToolTipText = "Introducir número"
         '
         'tsbIntroducirSimbolo
         '
@@ -2591,7 +2591,7 @@ Partial Class frmCartones
         Me.tsbIntroducirSimbolo.Size = New System.Drawing.Size(87, 49)
         Me.tsbIntroducirSimbolo.Text = "Introducir Bingo"
         Me.tsbIntroducirSimbolo.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
-        Me.tsbIntroducirSimbolo.ToolTipText = "Nueva"
+        Me.tsbIntroducirSimbolo.ToolTipText = "Introducir Bingo"
         '
         'ToolStripSeparator2
         '
@@ -2606,7 +2606,7 @@ Partial Class frmCartones
         Me.tsbAtras.Size = New System.Drawing.Size(78, 49)
         Me.tsbAtras.Text = "Cartones ant."
         Me.tsbAtras.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
-        Me.tsbAtras.ToolTipText = "Nueva"
+        Me.tsbAtras.ToolTipText = "Cartones ant."
         '
         'tsbsiguiente
         '
@@ -2616,7 +2616,7 @@ Partial Class frmCartones
         Me.tsbsiguiente.Size = New System.Drawing.Size(75, 49)
         Me.tsbsiguiente.Text = "Cartones sig."
         Me.tsbsiguiente.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
-        Me.tsbsiguiente.ToolTipText = "Nueva"
+        Me.tsbsiguiente.ToolTipText = "Cartones sig."
         '
         'ToolStripSeparator3
         '
@@ -2631,7 +2631,7 @@ Partial Class frmCartones
         Me.tsbImprimir.Size = New System.Drawing.Size(67, 49)
         Me.tsbImprimir.Text = "   Imprimir   "
         Me.tsbImprimir.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
-        Me.tsbImprimir.ToolTipText = "Nueva"
+        Me.tsbImprimir.ToolTipText = "Imprimir"
         '
         'tsbAyuda
         '
@@ -2641,7 +2641,7 @@ Partial Class frmCartones
         Me.tsbAyuda.Size = New System.Drawing.Size(60, 49)
         Me.tsbAyuda.Text = "   Ayuda   "
         Me.tsbAyuda.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
-        Me.tsbAyuda.ToolTipText = "Nueva"
+        Me.tsbAyuda.ToolTipText = "Ayuda"
         '
         'lblnombreSerie
         '

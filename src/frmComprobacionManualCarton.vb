@@ -171,6 +171,7 @@ Public Class frmComprobacionManualCarton
                     aNumerosEnCarton.Add(oColumn)
                 Next
             Loop
+            oRow.Close()
             Return aNumerosEnCarton
         Catch ex As Exception
             MsgBox(ex.Message & " |NumeroLineaCarton", MsgBoxStyle.Critical, "Error")
@@ -200,8 +201,8 @@ Public Class frmComprobacionManualCarton
         Me.pPanel.Visible = True
         Dim i As Integer
         If Me.CARTONES_PREMIADOS_CON_BINGO.Count > 0 Then
-            ' Text is appended, not replaced, so earlier results stay above the new ones. Both
-            ' bingo and line results go to txtBingo.
+            ' Text is appended, not replaced, so earlier results stay above the new ones. Bingo
+            ' results go to txtBingo and line results to txtLineas.
             Me.txtBingo.Text &= "Los siguientes cartones de la serie " & lbSeries.SelectedItem.ToString & " están premiados con Bingo en el actual sorteo:" & ControlChars.NewLine & ControlChars.NewLine
             For i = 0 To Me.CARTONES_PREMIADOS_CON_BINGO.Count - 1
                 Me.txtBingo.Text &= "Cartón Nº" & Me.CARTONES_PREMIADOS_CON_BINGO.Item(i) & ControlChars.NewLine
@@ -209,9 +210,9 @@ Public Class frmComprobacionManualCarton
         End If
 
         If Me.CARTONES_PREMIADOS_CON_LINEA.Count > 0 Then
-            Me.txtBingo.Text &= "Los siguientes cartones de la serie " & lbSeries.SelectedItem.ToString & " están premiados con líneas en el actual sorteo:" & ControlChars.NewLine & ControlChars.NewLine
+            Me.txtLineas.Text &= "Los siguientes cartones de la serie " & lbSeries.SelectedItem.ToString & " están premiados con líneas en el actual sorteo:" & ControlChars.NewLine & ControlChars.NewLine
             For i = 0 To Me.CARTONES_PREMIADOS_CON_LINEA.Count - 1
-                Me.txtBingo.Text &= "Cartón Nº" & Me.CARTONES_PREMIADOS_CON_LINEA.Item(i) & ControlChars.NewLine
+                Me.txtLineas.Text &= "Cartón Nº" & Me.CARTONES_PREMIADOS_CON_LINEA.Item(i) & ControlChars.NewLine
             Next
         End If
         Return

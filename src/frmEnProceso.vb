@@ -24,7 +24,7 @@ Public Class frmEnProceso
         ' Starts cancelled so any close before the draw finishes returns Cancel.
         CANCELADO = True
         pgProgreso.Value = 0
-        pgProgreso.Maximum = 100
+        pgProgreso.Maximum = 90
         SortearNumeros()
     End Sub
 

@@ -128,9 +128,10 @@ salir:
             strsql = "update numeros_cartones set casilla" & nCasilla & "=" & nValor & " where numero_carton=" & nCarton & " and id_serie=" & nId_serie
             General.CONEXION.Ejecutar_SQL(strsql, General.CONEXION.Conexion, True)
         Catch ex As Exception
-            ' The error is shown but not rethrown, so the caller carries on with the next cell.
+            ' The error is shown and rethrown, so CrearSerie stops and the series is not reported
+            ' as created.
             MsgBox(ex.Message & " |GuardarValorCasilla", MsgBoxStyle.Critical, "Error")
-            GoTo salir
+            Throw
         End Try
 salir:
     End Sub
@@ -308,8 +309,11 @@ salir:
 
             nNumero += 1
             ' After 1000 draws this returns early. Cells blanked so far stay at 0, and the
-            ' position fields are not cleared.
+            ' position fields are cleared for the next card.
             If nNumero > 1000 Then
+                POSICION_CASILLA_BINGO_A = 0
+                POSICION_CASILLA_BINGO_B = 0
+                POSICION_CASILLA_BINGO_C = 0
                 aColumnaBuenas.Clear()
                 aColumnaBuenas.Add(1)
                 aColumnaBuenas.Add(4)
@@ -345,6 +349,7 @@ salir:
                     End If
                 Next
             End While
+            reader.Close()
             ' Nine cells per row. Four zeros already means one more blank would leave the row with
             ' only 4 numbers.
             If nContador = 4 Then
@@ -460,6 +465,7 @@ salir:
                     End If
                 Next
             End While
+            reader.Close()
 
             ' Next(1, 99) yields 1 to 98, and 49 of those are below 50, so each of the first two
             ' numbered cells is picked half the time. At least two entries are required.

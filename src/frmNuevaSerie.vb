@@ -75,6 +75,8 @@ Public Class frmNuevaSerie
 
             If (General.ComprobarSiDisponeDeLicencia(General.TipoFuncion.crear_mas_2_cartones, False, CInt(txtNumeroCartones.Text)) = False) Then MsgBox("No puede crear más de 2 cartones con la licencia adquirida actualmente.", MsgBoxStyle.Information, "Atención") : Exit Sub
             If (General.ComprobarSiDisponeDeLicencia(General.TipoFuncion.crear_mas_8_cartones, False, CInt(txtNumeroCartones.Text)) = False) Then MsgBox("No puede crear más de 8 cartones con la licencia adquirida actualmente.", MsgBoxStyle.Information, "Atención") : Exit Sub
+            ' A new name may not be that of another series.
+            If (txtNombreSerie.Text <> cNombreSerieAntigua AndAlso ComprobarNombreSerieExiste(txtNombreSerie.Text) = True) Then MsgBox("Ya existe un nombre de serie guardada con el nombre: " & txtNombreSerie.Text & ". Por favor, escriba otro nombre diferente.", MsgBoxStyle.OkOnly, "Atención") : Exit Sub
             ' A lower count asks first and then deletes the extra cards. A higher count adds cards
             ' after the stored ones, for example 5 stored and 8 requested adds cards 6 to 8. An
             ' equal count changes no cards.

@@ -49,17 +49,19 @@ Partial Public Class frmPrincipal
     Private Sub SorteoDenumeros()
         Try
 
-            Dim Enproceso As New frmEnProceso()
+            ' The dialog is released when it closes.
+            Using Enproceso As New frmEnProceso()
 
-            ' The list is emptied before the dialog opens, so it is already cleared even when the
-            ' user then cancels.
-            NUMEROS_SORTEO.Clear()
-            ' ShowDialog blocks until frmEnProceso closes. Only Cancel stops here; every other
-            ' result falls through.
-            If Enproceso.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
-                MsgBox("El sorteo ha sido cancelado por el usuario.", MsgBoxStyle.Exclamation, "Atención")
-                Return
-            End If
+                ' The list is emptied before the dialog opens, so it is already cleared even when the
+                ' user then cancels.
+                NUMEROS_SORTEO.Clear()
+                ' ShowDialog blocks until frmEnProceso closes. Only Cancel stops here; every other
+                ' result falls through.
+                If Enproceso.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
+                    MsgBox("El sorteo ha sido cancelado por el usuario.", MsgBoxStyle.Exclamation, "Atención")
+                    Return
+                End If
+            End Using
 
         Catch ex As Exception
             ' The method name is appended to the message so the error box shows where the
@@ -100,7 +102,8 @@ Partial Public Class frmPrincipal
                 ' keeps the conversion from failing.
                 Bola = panelBolas.Controls(controles)
                 ' Each PictureBox gets its own Image loaded from the file, so one file read per
-                ' ball on the board, not one shared bitmap.
+                ' ball on the board, not one shared bitmap. The image it replaces is released.
+                If Not Bola.Image Is Nothing Then Bola.Image.Dispose()
                 Bola.Image = Image.FromFile(DIRECTORIO_IMAGEN_BOLA_ROJA)
                 ' Refresh repaints at once, so the board is redrawn while this loop is still
                 ' running instead of waiting for the next paint message.

@@ -2084,7 +2084,7 @@ Partial Class frmPrincipal
         Me.lblBola37.Size = New System.Drawing.Size(53, 34)
         Me.lblBola37.TabIndex = 657
         Me.lblBola37.Text = "37"
-        Me.lblBola37.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lblBola37.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'ptBola37
         '

@@ -82,6 +82,7 @@ Public Class frmSeleccioneCartonesJuego
         Catch ex As Exception
             MsgBox(ex.Message + " |CargarPremios", MsgBoxStyle.Critical, "Error")
         End Try
+        If Not dr Is Nothing Then dr.Close()
     End Sub
 
     Private Sub CargarCartonesFavoritos(ByVal id_serie As Integer)
@@ -103,6 +104,7 @@ Public Class frmSeleccioneCartonesJuego
         Catch ex As Exception
             MsgBox(ex.Message + " |CargarCartonesFavoritos", MsgBoxStyle.Information, "Atención")
         End Try
+        If Not dr Is Nothing Then dr.Close()
 
     End Sub
 
@@ -152,6 +154,8 @@ Public Class frmSeleccioneCartonesJuego
     Private Sub GuardarCarton(ByVal id_serie As Integer, ByVal nCarton As Integer)
 
         Try
+            ' A carton already saved is not saved twice.
+            EliminarCarton(id_serie, nCarton)
             General.CONEXION.Ejecutar_SQL("insert into cartones_favoritos (id_serie,carton) values (" & id_serie & "," & nCarton & ")", General.CONEXION.Conexion, True)
         Catch ex As Exception
             MsgBox(ex.Message + " |GuardarCarton", MsgBoxStyle.Critical, "Error")
@@ -207,15 +211,13 @@ Public Class frmSeleccioneCartonesJuego
             CargarCartonesFavoritos(Series.ObtenerIdSerie(lbSeries.SelectedItem.ToString))
     End Sub
 
-    Private Sub clbCartones_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles clbCartones.SelectedIndexChanged
+    Private Sub clbCartones_ItemCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemCheckEventArgs) Handles clbCartones.ItemCheck
 
-        Dim clb As New CheckedListBox
-        clb = CType(sender, CheckedListBox)
-
-        ' The carton number saved is the index plus one, matching the "Cartón Nº" label.
-        If clbCartones.GetItemChecked(clb.SelectedIndex) Then
-            GuardarCarton(Series.ObtenerIdSerie(lbSeries.SelectedItem.ToString), clb.SelectedIndex + 1)
-        Else : EliminarCarton(Series.ObtenerIdSerie(lbSeries.SelectedItem.ToString), clb.SelectedIndex + 1)
+        ' Each change of a mark is saved, whichever carton is selected. The carton number saved
+        ' is the index plus one, matching the "Cartón Nº" label.
+        If e.NewValue = CheckState.Checked Then
+            GuardarCarton(Series.ObtenerIdSerie(lbSeries.SelectedItem.ToString), e.Index + 1)
+        Else : EliminarCarton(Series.ObtenerIdSerie(lbSeries.SelectedItem.ToString), e.Index + 1)
         End If
 
     End Sub
@@ -224,8 +226,8 @@ Public Class frmSeleccioneCartonesJuego
 
             For i As Integer = 0 To clbCartones.Items.Count - 1
 
-                ' SetItemChecked does not raise SelectedIndexChanged, so each carton is written to
-                ' or removed from the database here.
+                ' SetItemChecked saves a mark that changes through ItemCheck; every carton is
+                ' also written to or removed from the database here, which leaves no duplicate.
                 clbCartones.SetItemChecked(i, bMarcar)
 
                 If bMarcar = True Then

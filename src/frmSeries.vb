@@ -28,7 +28,7 @@ Public Class frmSeries
             MsgBox(ex.Message & " |CargarSeries", MsgBoxStyle.Critical, "Error")
         End Try
 
-        DR.Close()
+        If Not DR Is Nothing Then DR.Close()
     End Sub
 
     Private Sub EscribirNumerosFilas()

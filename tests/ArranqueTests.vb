@@ -130,4 +130,16 @@ Public Class BaseDeDatosTests
         Assert.Equal(1, Series.NumeroSeriesCreadas)
     End Sub
 
+    <Fact>
+    Public Sub Una_serie_sin_cartones_tiene_0_cartones_sin_mensaje_de_error()
+        PrepararBBDD()
+        Series.GuardarSerieBBDD("Vacía")
+        Dim nSerie As Integer = Series.ObtenerIdSerie("Vacía")
+
+        Assert.Empty(Mensajes(Sub()
+                                  Assert.Equal(0, Series.ObtenerNumeroDeCartonesSerie(nSerie))
+                                  Assert.Equal(0, Series.UltimoCartonDeSerie(nSerie))
+                              End Sub))
+    End Sub
+
 End Class

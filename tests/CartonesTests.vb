@@ -41,6 +41,9 @@ Public Class NuevaSerieTests
 
         Assert.Contains("Ya existe", Aceptar("Sala", "4").Single)
         Assert.Equal(1, Series.NumeroSeriesCreadas)
+        Aceptar("Otra", "2")
+        Assert.Contains("Ya existe", Aceptar("Sala", "2", frmNuevaSerie.TipoForm.modificar_serie, "Otra").Single)
+        Assert.NotEqual(0, Series.ObtenerIdSerie("Otra"))
     End Sub
 
     <Fact>
@@ -147,6 +150,8 @@ Public Class EditorCartonesTests
         Dim aTextos = EnElEditor(Sub(oCartones)
                                      oCartones.tsbIntroducirNumero.PerformClick()
                                      oCartones.tsbIntroducirSimbolo.PerformClick()
+                                     oCartones.cbseries.SelectedIndex = -1
+                                     oCartones.cbseries.SelectedIndex = 0
                                      Pulsar(oCartones.txtC1N02)
                                      Assert.Equal(Color.Yellow, oCartones.txtC1N02.BackColor)
                                      oCartones.tsbIntroducirSimbolo.PerformClick()
@@ -227,6 +232,23 @@ Public Class EditorCartonesTests
         Assert.Equal(vbTab & "Sala   Cartón: 7" & StrDup(10, vbTab) & "Sala   Cartón: 8", aLineas(0))
         Assert.Equal(vbTab & "X	11	X	31	X	51	X	71	81" & vbTab & vbTab & String.Join(vbTab, Enumerable.Repeat("X", 9)), aLineas(1))
         Assert.Contains("Sala   Cartón: 12", aLineas(8))
+    End Sub
+
+    <Fact>
+    Public Sub Sin_conexion_con_la_base_de_datos_el_editor_avisa_del_error_al_elegir_una_serie()
+        PrepararBBDD()
+        SerieConCartones("Sala", 2)
+        Dim oCartones As New frmCartones
+        oCartones.Show()
+        CONEXION.Conexion.Close()
+
+        Dim aTextos = Mensajes(Sub()
+                                   oCartones.cbseries.SelectedIndex = -1
+                                   oCartones.cbseries.SelectedIndex = 0
+                               End Sub)
+
+        Assert.Contains(aTextos, Function(c) c.EndsWith("|ObtenerNumeroDeCartonesSerie"))
+        Assert.Contains(aTextos, Function(c) c.EndsWith("|RellenarCasillasDeSerie"))
     End Sub
 
 End Class

@@ -106,6 +106,30 @@ Public Class CartonesEnJuegoTests
         Assert.Empty(Series.CARTONES_EN_JUEGO)
     End Sub
 
+    <Fact>
+    Public Sub Cada_marca_que_cambia_se_guarda_una_vez_este_o_no_seleccionado_su_carton()
+        PrepararBBDD()
+        Series.GuardarSerieBBDD("Sala")
+        Series.GuardarNumeroCartonesSerieCreada(Series.ObtenerIdSerie("Sala"), 3)
+        Dim oPrincipal As frmPrincipal = AbrirPrincipal()
+
+        Mensajes(Sub() oPrincipal.btnCartonesSerie.PerformClick(), cPantalla:="frmSeleccioneCartonesJuego", oEnPantalla:=
+            Sub(f)
+                Dim oSeleccion = CType(f, frmSeleccioneCartonesJuego)
+                oSeleccion.btnMarcar.PerformClick()
+                oSeleccion.btnMarcar.PerformClick()
+                oSeleccion.clbCartones.SelectedIndex = 1
+                oSeleccion.clbCartones.SelectedIndex = 2
+                ' Como la barra espaciadora: cambia la marca del cartón seleccionado.
+                oSeleccion.clbCartones.SetItemChecked(2, False)
+                oSeleccion.btnCerrar.PerformClick()
+            End Sub)
+
+        CONEXION.Ejecutar_SQL("select carton from cartones_favoritos", CONEXION.Conexion, True)
+        Assert.Equal(2, CONEXION.NumeroRegistrosDevueltos)
+        Assert.Equal({1, 2}, Series.ObtenerTodosCartonesSeriesFavoritas(Series.ObtenerIdSerie("Sala")).Cast(Of Integer).OrderBy(Function(n) n).ToArray)
+    End Sub
+
 End Class
 
 Public Class ComprobacionManualTests
@@ -129,7 +153,8 @@ Public Class ComprobacionManualTests
                 Dim oComprobacion = CType(f, frmComprobacionManualCarton)
                 oComprobacion.btnComprobarEnSerie.PerformClick()
                 Assert.True(oComprobacion.pPanel.Visible)
-                cResultado = oComprobacion.txtBingo.Text
+                Assert.Equal("", oComprobacion.txtBingo.Text)
+                cResultado = oComprobacion.txtLineas.Text
                 oComprobacion.btnCerrarPanel.PerformClick()
                 oComprobacion.clbCartones.SetItemChecked(2, True)
                 oComprobacion.btnComprobarCarton.PerformClick()
@@ -137,7 +162,6 @@ Public Class ComprobacionManualTests
                 oComprobacion.btnCerrar.PerformClick()
             End Sub)
 
-        Assert.DoesNotContain("Bingo", cResultado)
         Assert.Contains("líneas en el actual sorteo:" & vbCrLf & vbCrLf & "Cartón Nº1" & vbCrLf & "Cartón Nº1" & vbCrLf & "Cartón Nº2" & vbCrLf & "Cartón Nº2" & vbCrLf, cResultado)
         Assert.DoesNotContain("Nº3", cResultado)
         Assert.Contains("No hay ningún premio", aTextos.Single)
