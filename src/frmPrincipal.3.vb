@@ -49,19 +49,19 @@ Partial Public Class frmPrincipal
     Private Sub SorteoDenumeros()
         Try
 
-            ' The dialog is released when it closes.
-            Using Enproceso As New frmEnProceso()
+            Dim Enproceso As New frmEnProceso()
 
-                ' The list is emptied before the dialog opens, so it is already cleared even when the
-                ' user then cancels.
-                NUMEROS_SORTEO.Clear()
-                ' ShowDialog blocks until frmEnProceso closes. Only Cancel stops here; every other
-                ' result falls through.
-                If Enproceso.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
-                    MsgBox("El sorteo ha sido cancelado por el usuario.", MsgBoxStyle.Exclamation, "Atención")
-                    Return
-                End If
-            End Using
+            ' The list is emptied before the dialog opens, so it is already cleared even when the
+            ' user then cancels.
+            NUMEROS_SORTEO.Clear()
+            ' ShowDialog blocks until frmEnProceso closes, and the dialog is then released. Only
+            ' Cancel stops here; every other result falls through.
+            If Enproceso.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
+                Enproceso.Dispose()
+                MsgBox("El sorteo ha sido cancelado por el usuario.", MsgBoxStyle.Exclamation, "Atención")
+                Return
+            End If
+            Enproceso.Dispose()
 
         Catch ex As Exception
             ' The method name is appended to the message so the error box shows where the
