@@ -85,12 +85,17 @@ Public Class CartonesEnJuegoTests
                 Dim oSeleccion = CType(f, frmSeleccioneCartonesJuego)
                 Assert.Equal(3, oSeleccion.clbCartones.Items.Count)
                 oSeleccion.btnMarcar.PerformClick()
-                oSeleccion.clbCartones.SetItemChecked(0, False)
+                oSeleccion.btnMarcar.PerformClick()
                 oSeleccion.clbCartones.SelectedIndex = 0
+                ' Como la barra espaciadora: cambia la marca del cartón seleccionado.
+                oSeleccion.clbCartones.SetItemChecked(0, False)
+                oSeleccion.clbCartones.SelectedIndex = 1
                 oSeleccion.cbAvisarPremio.Checked = True
                 oSeleccion.btnCerrar.PerformClick()
             End Sub)
 
+        CONEXION.Ejecutar_SQL("select carton from cartones_favoritos", CONEXION.Conexion, True)
+        Assert.Equal(2, CONEXION.NumeroRegistrosDevueltos)
         Assert.Equal({2, 3}, Series.ObtenerTodosCartonesSeriesFavoritas(Series.ObtenerIdSerie("Sala")).Cast(Of Integer).OrderBy(Function(n) n).ToArray)
         Assert.Equal({2, 3}, Series.CARTONES_EN_JUEGO.Cast(Of Integer).OrderBy(Function(n) n).ToArray)
         Assert.True(Sorteo.AVISA_PREMIO)
@@ -104,30 +109,6 @@ Public Class CartonesEnJuegoTests
                 oSeleccion.btnCerrar.PerformClick()
             End Sub)
         Assert.Empty(Series.CARTONES_EN_JUEGO)
-    End Sub
-
-    <Fact>
-    Public Sub Cada_marca_que_cambia_se_guarda_una_vez_este_o_no_seleccionado_su_carton()
-        PrepararBBDD()
-        Series.GuardarSerieBBDD("Sala")
-        Series.GuardarNumeroCartonesSerieCreada(Series.ObtenerIdSerie("Sala"), 3)
-        Dim oPrincipal As frmPrincipal = AbrirPrincipal()
-
-        Mensajes(Sub() oPrincipal.btnCartonesSerie.PerformClick(), cPantalla:="frmSeleccioneCartonesJuego", oEnPantalla:=
-            Sub(f)
-                Dim oSeleccion = CType(f, frmSeleccioneCartonesJuego)
-                oSeleccion.btnMarcar.PerformClick()
-                oSeleccion.btnMarcar.PerformClick()
-                oSeleccion.clbCartones.SelectedIndex = 1
-                oSeleccion.clbCartones.SelectedIndex = 2
-                ' Como la barra espaciadora: cambia la marca del cartón seleccionado.
-                oSeleccion.clbCartones.SetItemChecked(2, False)
-                oSeleccion.btnCerrar.PerformClick()
-            End Sub)
-
-        CONEXION.Ejecutar_SQL("select carton from cartones_favoritos", CONEXION.Conexion, True)
-        Assert.Equal(2, CONEXION.NumeroRegistrosDevueltos)
-        Assert.Equal({1, 2}, Series.ObtenerTodosCartonesSeriesFavoritas(Series.ObtenerIdSerie("Sala")).Cast(Of Integer).OrderBy(Function(n) n).ToArray)
     End Sub
 
 End Class
