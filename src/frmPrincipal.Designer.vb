@@ -1,6 +1,10 @@
 Partial Class frmPrincipal
     Inherits System.Windows.Forms.Form
 
+#Region " Windows Form Designer generated code "
+
+#End Region
+
     'NOTA: el Diseñador de Windows Forms necesita el siguiente procedimiento
     'Se puede modificar usando el Diseñador de Windows Forms.  
     'No lo modifique con el editor de código.
