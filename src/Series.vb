@@ -1,5 +1,4 @@
 Imports Access
-Imports System.Data.Common
 Imports System.Data.OleDb
 ''' <summary>
 ''' State shared by the whole program: the series and cards in play plus settings read from

@@ -139,7 +139,7 @@ Partial Public Class frmCartones
         Dim sQuery As String = ""
         Dim sInterValoresInsert As String = ""
         Dim arrCartones As New ArrayList
-        Dim iNumeroCasilla, iNumeroCarton, iConta, iContaControlPanel, nTotalCartonesSerie, iNumeroCartonIncial, iNumeroCartonFinal As Integer
+        Dim iNumeroCarton, iConta, iContaControlPanel, iNumeroCartonIncial, iNumeroCartonFinal As Integer
         Dim txtCasilla As TextBox
 
         Try
@@ -148,8 +148,6 @@ Partial Public Class frmCartones
             If RELLENAR_DATOS_CARTON = True Then
                 Exit Sub
             End If
-
-            nTotalCartonesSerie = Series.ObtenerNumeroDeCartonesSerie(ID_SERIE)
 
             'Hacerlo pagina por pagina (es decir si estamos en la página 2 para atras toda la información es correcta)
             'Obtener los cartónes de la página actual
@@ -209,10 +207,9 @@ TerminarInsertCasilla:
     Private Sub RellenarCasillasDeSerie(ByVal id_serie As Integer, ByVal nPagina As Integer)
         Dim arrCartones As New ArrayList
         Dim readLectura As OleDb.OleDbDataReader = Nothing
-        Dim iConta, iContaControlPanel, iNumeroCarton, iNumeroCartonIncial, iNumeroCartonFinal, iNumeroUltimoCarton As Integer
+        Dim iConta, iContaControlPanel, iNumeroCartonIncial, iNumeroCartonFinal, iNumeroUltimoCarton As Integer
         Dim sTextoCarton As String
         Dim txtCasilla As TextBox
-        Dim sValor As String
 
         Try
 
@@ -259,7 +256,6 @@ TerminarInsertCasilla:
                         txtCasilla.Text = ""
                         txtCasilla.BackColor = Color.FromArgb(COLOR_CASILLA_BINGO)
                     Else
-                        sValor = readLectura(iContaControlPanel - 1).ToString
                         txtCasilla.Text = readLectura(iContaControlPanel - 1).ToString
                         txtCasilla.BackColor = Color.White
                     End If
@@ -365,8 +361,7 @@ TerminarInsertCasilla:
             Exit Sub
         End If
 
-        Dim txtRecuadro As New TextBox
-        txtRecuadro = CType(sender, TextBox)
+        Dim txtRecuadro As TextBox = CType(sender, TextBox)
         txtRecuadro.BackColor = Color.Yellow
     End Sub
 
@@ -388,9 +383,7 @@ TerminarInsertCasilla:
         RELLENAR_DATOS_CARTON = False
 
         Dim key As Short
-        Dim txtRecuadro As New TextBox
         key = CShort(Asc(e.KeyChar))
-        txtRecuadro = CType(sender, TextBox)
 
         key = SoloNumeros(key)
 
@@ -413,8 +406,7 @@ TerminarInsertCasilla:
             Exit Sub
         End If
 
-        Dim txtRecuadro As New TextBox
-        txtRecuadro = CType(sender, TextBox)
+        Dim txtRecuadro As TextBox = CType(sender, TextBox)
 
         ' On leaving a cell its colour again reflects its content: the bingo colour when empty,
         ' white when it holds a number.
@@ -439,8 +431,7 @@ TerminarInsertCasilla:
         End If
 
 
-        Dim txtRecuadro As New TextBox
-        txtRecuadro = CType(sender, TextBox)
+        Dim txtRecuadro As TextBox = CType(sender, TextBox)
 
         'Al principio le comprobaremos si no ha escrito nada más que el 0
         'en tal caso borraremos el cero.
@@ -641,7 +632,7 @@ TerminarInsertCasilla:
         If Me.cbseries.Items.Count > 0 Then
             ' Selecting the last entry raises SelectedIndexChanged, which loads that series from
             ' page 1.
-            Me.cbseries.SelectedIndex = CInt(Me.cbseries.Items.Count - 1)
+            Me.cbseries.SelectedIndex = Me.cbseries.Items.Count - 1
         End If
     End Sub
 
@@ -818,7 +809,6 @@ TerminarInsertCasilla:
         'Pulsando el botón se utilizará el recuadro seleccionado del cartón. Si no hay ningún recuadro
         'seleccionado se preguntará que se quiere cambiar, y se permitirá al usuario introducir a mano el
         'numero de la casilla.
-        Dim arrCartones As New ArrayList
         Dim txtRecuadro As TextBox
         Dim sNumero As String = ""
         Dim iNumero As Integer
@@ -864,7 +854,6 @@ TerminarInsertCasilla:
 
     Private Sub tsbIntroducirSimbolo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbIntroducirSimbolo.Click
         'Hacemos blanco la casilla seleccionada. Por lo cual significa que no hay número y nunca saldrá.
-        Dim arrCartones As New ArrayList
         Dim txtRecuadro As TextBox
 
         Try

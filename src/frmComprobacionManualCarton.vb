@@ -68,7 +68,6 @@ Public Class frmComprobacionManualCarton
         End Try
     End Sub
     Private Sub CargarCartonesSerie(ByVal cNombreSerie As String)
-        Dim aCarton As New ArrayList
         Dim nNumeroDeCartones As Integer
         Dim i As Integer
         Try
@@ -87,9 +86,6 @@ Public Class frmComprobacionManualCarton
         Dim nCarton As Integer
         Dim aNumerosLineaCarton As New ArrayList
         Dim aNumerosLineaCartonTemp As New ArrayList
-        Dim aNumerosCartonGanador As New ArrayList
-        Dim aNumeroCartonPremiado As New ArrayList
-        Dim aNumerosASoltar As New ArrayList
         Dim aCartonesSerie As New ArrayList
         Dim i As Integer
         Dim nLinea As Integer
@@ -149,10 +145,8 @@ Public Class frmComprobacionManualCarton
     Private Function NumerosLineaCarton(ByVal id_serie As Integer, ByVal nCarton As Integer, ByVal nLinea As Integer) As ArrayList
         Dim cqry As String = ""
         Dim aNumerosEnCarton As New ArrayList
-        Dim oRow As OleDbDataReader
-        Dim oColumn As Object
+        Dim oRow As OleDbDataReader = Nothing
         Dim i As Integer
-        oRow = Nothing
         Try
             If nLinea = 1 Then
                 ' Cells are numbered down the columns, three per column over nine columns, so row
@@ -166,9 +160,8 @@ Public Class frmComprobacionManualCarton
             oRow = CONEXION.Ejecutar_SQL("select " & cqry & " from numeros_cartones where id_serie=" & id_serie & " and numero_carton=" & nCarton, CONEXION.Conexion, True)
             'Cargamos los números del carton /linea
             Do While oRow.Read
-                For i = 0 To 8 Step 1
-                    oColumn = oRow(i)
-                    aNumerosEnCarton.Add(oColumn)
+                For i = 0 To 8
+                    aNumerosEnCarton.Add(oRow(i))
                 Next
             Loop
             oRow.Close()

@@ -43,7 +43,6 @@ Public Class frmGeneradorSeries
     ''' </returns>
     ''' <remarks>No pueden salir numeros duplicados por columna</remarks>
     Private Function CrearSerie()
-        Dim aColumna As New ArrayList
         Dim aNumeros As New ArrayList
         Try
 
@@ -74,7 +73,6 @@ Public Class frmGeneradorSeries
             nIdSerie = Series.ObtenerUltimoNumeroSerieCreada()
 
             For nCarton As Integer = 1 To CInt(nudCartones.Value) 'Bucle para crear los cartones que pide el usuario
-                aColumna.Clear() 'Limpíamos el array de los numeros de columna
 
                 For nColumna As Integer = 1 To 9
                     aNumeros.Clear()
@@ -100,7 +98,7 @@ Public Class frmGeneradorSeries
                 Next
 
                 'Ya están puestos los numeros por columna, asi que hay que quitar 4 casillas bingos. Dejando 2 casillas bingos por columna
-                aColumna = PonerColumnaDosCasillasBingo(nIdSerie, nCarton)
+                PonerColumnaDosCasillasBingo(nIdSerie, nCarton)
 
             Next
             ' Set only when the whole series has been written.
@@ -133,7 +131,6 @@ salir:
             MsgBox(ex.Message & " |GuardarValorCasilla", MsgBoxStyle.Critical, "Error")
             Throw
         End Try
-salir:
     End Sub
     ''' <summary>
     ''' Poner el número obligatoriamente por cada columna

@@ -107,9 +107,7 @@ Public Class frmNuevaSerie
     ''' </summary>
     Private Sub txtNumeroCartones_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtNumeroCartones.KeyPress
         Dim KeyAscii As Short
-        Dim TexBox As New TextBox
         KeyAscii = Asc(e.KeyChar)
-        TexBox = CType(sender, TextBox)
         KeyAscii = SoloNumeros(KeyAscii)
         If KeyAscii = 0 Then
             e.Handled = True

@@ -49,9 +49,6 @@ Public Class frmPremios
         If (JUGAR_DINERO = False) Then
             ' With no money in play, the money column is hidden by giving it zero width.
             lstPremios.Columns(5).Width = 0
-        Else
-            Dim nCantidadPremioBingo As String = CantidadGanadaBingo()
-            Dim nCantidadPremioLinea As String = CantidadGanadaLinea()
         End If
 
         ' The three lists are parallel and indexed by i, so each must hold at least as many

@@ -709,7 +709,7 @@ Partial Public Class frmPrincipal
 
     Private Sub frmPrincipal_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The three-argument FromArgb makes an opaque colour with red 168, green 249 and blue 253.
-        SplitContainer1.Panel1.BackColor = System.Drawing.Color.FromArgb(CType(168, Byte), CType(249, Byte), CType(253, Byte))
+        SplitContainer1.Panel1.BackColor = System.Drawing.Color.FromArgb(168, 249, 253)
 
         InicializarBolas()
 

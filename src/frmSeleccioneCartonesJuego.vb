@@ -111,7 +111,6 @@ Public Class frmSeleccioneCartonesJuego
     Private Sub CargarCartonesSerie(ByVal cNombreSerie As String)
 
         Dim nNumeroDeCartones As Integer
-        Dim Lista As New ArrayList
 
         Try
 
