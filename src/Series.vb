@@ -140,11 +140,11 @@ Module Series
     ''' Only the name is written. The id is read afterwards with ObtenerUltimoNumeroSerieCreada.
     ''' </summary>
     Public Sub GuardarSerieBBDD(ByVal cNombre As String)
-        Dim cCampos As New ArrayList
+        Dim aCampos As New ArrayList
         Dim aValores As New ArrayList
         Dim aTipos As New ArrayList
         Try
-            cCampos.Add("nombre_serie")
+            aCampos.Add("nombre_serie")
 
             aValores.Add(cNombre)
 
@@ -152,7 +152,7 @@ Module Series
 
             ' Guarda los datos necesarios.
             With CONEXION
-                .InsertarRegistro(.Conexion, "series", cCampos, aValores, aTipos)
+                .InsertarRegistro(.Conexion, "series", aCampos, aValores, aTipos)
             End With
 
         Catch excepcion As Exception
@@ -166,14 +166,14 @@ Module Series
     ''' greater than count, nothing is inserted.
     ''' </summary>
     Public Sub GuardarNumeroCartonesSerieCreada(ByVal nId_serie As Integer, ByVal nNumeroCartones As Integer, Optional ByVal nComenzarPorCarton As Integer = 1)
-        Dim cCampos As New ArrayList
+        Dim aCampos As New ArrayList
         Dim aValores As New ArrayList
         Dim aTipos As New ArrayList
         ' The three lists stay parallel: index 0 is id_serie, 1 is numero_carton, and 2 to 28 are
         ' casilla1 to casilla27. So casilla j sits at index j + 1.
         Try
-            cCampos.Add("id_serie")
-            cCampos.Add("numero_carton")
+            aCampos.Add("id_serie")
+            aCampos.Add("numero_carton")
 
             aTipos.Add(Access.Access.TipoDeValores.Numérico)
             aTipos.Add(Access.Access.TipoDeValores.Numérico)
@@ -182,7 +182,7 @@ Module Series
             aValores.Add(0)
 
             For i As Integer = 1 To 27
-                cCampos.Add("casilla" & i)
+                aCampos.Add("casilla" & i)
 
                 aTipos.Add(Access.Access.TipoDeValores.Numérico)
 
@@ -198,7 +198,7 @@ Module Series
                     aValores(j + 1) = 0
                 Next
 
-                CONEXION.InsertarRegistro(CONEXION.Conexion, "numeros_cartones", cCampos, aValores, aTipos)
+                CONEXION.InsertarRegistro(CONEXION.Conexion, "numeros_cartones", aCampos, aValores, aTipos)
             Next
         Catch excepcion As Exception
             MsgBox(excepcion.Message & " |GuardarNumeroCartonesSerieCreada", MsgBoxStyle.OkOnly, "Error")
@@ -206,18 +206,18 @@ Module Series
     End Sub
 
     Public Sub ModificarSerieBBDD(ByVal cNombreAntiguaSerie As String, ByVal cNombreNuevaSerie As String)
-        Dim cCampos As New ArrayList
+        Dim aCampos As New ArrayList
         Dim aValores As New ArrayList
         Dim aTipos As New ArrayList
         Try
-            cCampos.Add("nombre_serie")
+            aCampos.Add("nombre_serie")
             aValores.Add(cNombreNuevaSerie)
             aTipos.Add(Access.Access.TipoDeValores.Cadena)
 
             With CONEXION
                 ' Single quotes in the old name are doubled so the text matches inside the SQL
                 ' literal. Every row with that name is renamed.
-                .ModificarRegistros(.Conexion, "series", cCampos, aValores, aTipos, "nombre_serie='" & Replace(cNombreAntiguaSerie, "'", "''") & "'")
+                .ModificarRegistros(.Conexion, "series", aCampos, aValores, aTipos, "nombre_serie='" & Replace(cNombreAntiguaSerie, "'", "''") & "'")
             End With
         Catch excepcion As Exception
             MsgBox(excepcion.Message & " |ModificarSerieBBDD", MsgBoxStyle.OkOnly, "Error")

@@ -145,7 +145,7 @@ Public Class frmComprobacionManualCarton
     Private Function NumerosLineaCarton(ByVal id_serie As Integer, ByVal nCarton As Integer, ByVal nLinea As Integer) As ArrayList
         Dim cqry As String = ""
         Dim aNumerosEnCarton As New ArrayList
-        Dim oRow As OleDbDataReader = Nothing
+        Dim drResultado As OleDbDataReader = Nothing
         Dim i As Integer
         Try
             If nLinea = 1 Then
@@ -157,14 +157,14 @@ Public Class frmComprobacionManualCarton
             ElseIf nLinea = 3 Then
                 cqry = "casilla3,casilla6,casilla9,casilla12,casilla15,casilla18,casilla21,casilla24,casilla27"
             End If
-            oRow = CONEXION.Ejecutar_SQL("select " & cqry & " from numeros_cartones where id_serie=" & id_serie & " and numero_carton=" & nCarton, CONEXION.Conexion, True)
+            drResultado = CONEXION.Ejecutar_SQL("select " & cqry & " from numeros_cartones where id_serie=" & id_serie & " and numero_carton=" & nCarton, CONEXION.Conexion, True)
             'Cargamos los números del carton /linea
-            Do While oRow.Read
+            Do While drResultado.Read
                 For i = 0 To 8
-                    aNumerosEnCarton.Add(oRow(i))
+                    aNumerosEnCarton.Add(drResultado(i))
                 Next
             Loop
-            oRow.Close()
+            drResultado.Close()
             Return aNumerosEnCarton
         Catch ex As Exception
             MsgBox(ex.Message & " |NumeroLineaCarton", MsgBoxStyle.Critical, "Error")
@@ -173,17 +173,17 @@ Public Class frmComprobacionManualCarton
     End Function
     Private Function ComprobarTodosNumerosEstanEnVerde(ByVal aNumerosEnVerde As ArrayList, ByVal aNumerosLineaCarton As ArrayList) As Boolean
         Dim i As Integer
-        Dim nTemp As Integer
+        Dim nCasillasCompletas As Integer
         Try
             For i = 0 To aNumerosLineaCarton.Count - 1
                 'Debe comprobar si es un numero o una estrella
                 If aNumerosEnVerde.Contains(CInt(aNumerosLineaCarton(i))) Or aNumerosLineaCarton(i) = 0 Then
-                    nTemp = nTemp + 1
+                    nCasillasCompletas = nCasillasCompletas + 1
                 End If
             Next
             ' An empty line counts as complete, so a card with no row in numeros_cartones passes
             ' all three lines and is reported as bingo.
-            If nTemp = aNumerosLineaCarton.Count Then Return True
+            If nCasillasCompletas = aNumerosLineaCarton.Count Then Return True
             Return False
         Catch ex As Exception
             MsgBox(ex.Message & " |ComprobarTodosNumerosEstanEnVerde", MsgBoxStyle.Critical, "Error")

@@ -3,7 +3,7 @@ Public Class frmPremios
     Private aCartonesPremio As New ArrayList
     Private aTipoPremio As New ArrayList
     Private bBingo As Boolean
-    Private nGeneral As Boolean
+    Private bGeneral As Boolean
 
     Public Sub New(ByVal Bingo As Boolean)
 
@@ -14,7 +14,7 @@ Public Class frmPremios
         bBingo = Bingo
         ' Set before MostrarEtiquetaPremio, because the amount functions read it. This constructor
         ' leaves aTipoPremio empty, so without it the winner count would be 0 and the amount "0".
-        nGeneral = True
+        bGeneral = True
         MostrarEtiquetaPremio()
 
         If bBingo Then
@@ -94,7 +94,7 @@ Public Class frmPremios
     End Sub
 
     Private Function CantidadGanadaLinea() As String
-        Dim nResult As String = ""
+        Dim cResultado As String = ""
         Try
             Dim nnumGanadores As Integer
 
@@ -105,32 +105,32 @@ Public Class frmPremios
             Next
 
             If DINERO_JUGADO = 0 Then
-                nResult = "0"
+                cResultado = "0"
             End If
 
-            ' Only the first constructor sets nGeneral. It treats the prize as going to a single
+            ' Only the first constructor sets bGeneral. It treats the prize as going to a single
             ' winner, so the whole share is shown undivided.
-            If nGeneral Then
+            If bGeneral Then
                 nnumGanadores = 1
             End If
-            Dim nResultad As Decimal
+            Dim dResultado As Decimal
             ' The line share is rounded to 1 decimal, then split among the winners and rounded to
             ' 2 decimals. For example, 50 played at 30% gives 15, and 2 line winners get 7.5 each.
-            nResultad = FormatNumber((Sorteo.DINERO_JUGADO * Sorteo.PORCENTAJE_PREMIO_LINEA / 100), 1)
+            dResultado = FormatNumber((Sorteo.DINERO_JUGADO * Sorteo.PORCENTAJE_PREMIO_LINEA / 100), 1)
             If nnumGanadores > 0 Then
-                nResultad = FormatNumber(nResultad / nnumGanadores, 2)
-                nResult = nResultad
+                dResultado = FormatNumber(dResultado / nnumGanadores, 2)
+                cResultado = dResultado
             Else
-                nResult = "0"
+                cResultado = "0"
             End If
         Catch ex As Exception
             MsgBox(ex.Message & " |CantidadGanadaLinea", MsgBoxStyle.Critical, "Error")
         End Try
-        Return nResult
+        Return cResultado
     End Function
 
     Private Function CantidadGanadaBingo() As String
-        Dim nResult As String = ""
+        Dim cResultado As String = ""
         Try
             Dim nnumGanadores As Integer
 
@@ -140,27 +140,27 @@ Public Class frmPremios
                 End If
             Next
             If DINERO_JUGADO = 0 Then
-                nResult = "0"
+                cResultado = "0"
             End If
-            If nGeneral Then
+            If bGeneral Then
                 nnumGanadores = 1
             End If
 
-            Dim nResultad As Decimal
+            Dim dResultado As Decimal
             ' The bingo prize is whatever is left after the rounded line share. For example, 50
             ' played at 30% leaves 50 - 15 = 35, and 3 bingo winners get 11.67 each.
-            nResultad = CDbl(Sorteo.DINERO_JUGADO) - FormatNumber((Sorteo.DINERO_JUGADO * Sorteo.PORCENTAJE_PREMIO_LINEA / 100), 1)
+            dResultado = CDbl(Sorteo.DINERO_JUGADO) - FormatNumber((Sorteo.DINERO_JUGADO * Sorteo.PORCENTAJE_PREMIO_LINEA / 100), 1)
 
             If nnumGanadores > 0 Then
-                nResultad = FormatNumber(nResultad / nnumGanadores, 2)
-                Return nResultad
+                dResultado = FormatNumber(dResultado / nnumGanadores, 2)
+                Return dResultado
             Else
                 Return "0"
             End If
         Catch ex As Exception
             MsgBox(ex.Message & " |CantidadGanadaBingo", MsgBoxStyle.Critical, "Error")
         End Try
-        Return nResult
+        Return cResultado
     End Function
 
 #Region "Componentes"
@@ -205,11 +205,11 @@ Public Class frmPremios
     End Sub
 
     Friend Shared Function ComprobarTodosNumerosEstanEnVerde(ByVal aNumerosEnVerde As ArrayList, ByVal aNumerosLineaCarton As ArrayList) As Boolean
-        Dim numaUtilizar As Integer
+        Dim nCasillasCompletas As Integer
         Try
             For i = 0 To aNumerosLineaCarton.Count - 1
                 If aNumerosEnVerde.Contains(CInt(aNumerosLineaCarton(i))) Then
-                    numaUtilizar = numaUtilizar + 1
+                    nCasillasCompletas = nCasillasCompletas + 1
                 End If
             Next
             'a los números que no hay que mostrar
@@ -217,10 +217,10 @@ Public Class frmPremios
                 ' A 0 marks a blank cell, which counts as already covered. A line with no numbers
                 ' therefore returns True.
                 If (aNumerosLineaCarton(i) = 0) Then
-                    numaUtilizar = numaUtilizar + 1
+                    nCasillasCompletas = nCasillasCompletas + 1
                 End If
             Next
-            If numaUtilizar = aNumerosLineaCarton.Count Then
+            If nCasillasCompletas = aNumerosLineaCarton.Count Then
                 Return True
             Else
                 Return False

@@ -90,7 +90,7 @@ Partial Public Class frmPrincipal
         BOLA_ANTERIOR = 0
         BOLAS_EXTRAIDAS = 0
 
-        Dim Bola2 As Label
+        Dim lblBola As Label
 
         ' Only direct children of panelBolas are visited; a ball inside a nested container would
         ' keep its colour.
@@ -119,8 +119,8 @@ Partial Public Class frmPrincipal
             If TypeOf (panelBolas.Controls(controles)) Is Label Then
 
                 ' Same implicit narrowing as the PictureBox pass, guarded by the Label test.
-                Bola2 = panelBolas.Controls(controles)
-                Bola2.BackColor = Color.Red
+                lblBola = panelBolas.Controls(controles)
+                lblBola.BackColor = Color.Red
             End If
 
         Next
