@@ -48,7 +48,7 @@ Public Class frmPremios
     Private Sub RellenarTabla()
         If (JUGAR_DINERO = False) Then
             ' With no money in play, the money column is hidden by giving it zero width.
-            lstPremios.Columns(5).Width = 0
+            colDinero.Width = 0
         End If
 
         ' The three lists are parallel and indexed by i, so each must hold at least as many
